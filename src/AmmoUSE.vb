@@ -3,7 +3,7 @@ Imports System.Data.SQLite
 Imports System.Windows.Forms.ListView
 
 Public Class AmmoUSE
-    Sub Refreshme()
+    Shared Sub Refreshme(LV1 As ListView)
         Try
             LV1.Items.Clear()
             Connection()
@@ -64,7 +64,7 @@ Public Class AmmoUSE
             .Columns.Add("Available", 100)
             .Columns.Add("TAC", 100)
         End With
-        Refreshme()
+        Refreshme(LV1)
     End Sub
 
     Private Sub LV1_DoubleClick(sender As Object, e As EventArgs) Handles LV1.DoubleClick

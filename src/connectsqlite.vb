@@ -66,4 +66,37 @@ Module connectsqlite
         End Try
     End Sub
 
+    ''' <summary>
+    ''' Fills a combo box with the first column of each row that sql reads.
+    ''' </summary>
+    Public Sub FillCombo(cb As ComboBox, sql As String)
+        cb.Items.Clear()
+        Connection()
+        SQLcommand = connect.CreateCommand
+        SQLcommand.CommandText = sql
+        Dim rdr As SQLiteDataReader = SQLcommand.ExecuteReader()
+        While rdr.Read()
+            cb.Items.Add(rdr(0).ToString)
+        End While
+        rdr.Close()
+        rdr.Dispose()
+        SQLcommand.Dispose()
+        connect.Close()
+    End Sub
+
+    ''' <summary>
+    ''' Runs one statement that reads nothing, its values bound in order as @p0, @p1 and so on.
+    ''' </summary>
+    Public Sub ExecSQL(sql As String, ParamArray values() As Object)
+        Connection()
+        SQLcommand = connect.CreateCommand
+        SQLcommand.CommandText = sql
+        For i As Integer = 0 To values.Length - 1
+            SQLcommand.Parameters.AddWithValue("@p" & i, values(i))
+        Next
+        SQLcommand.ExecuteNonQuery()
+        SQLcommand.Dispose()
+        connect.Close()
+    End Sub
+
 End Module
