@@ -18,12 +18,13 @@ Module connectsqlite
             Dim DBfile As String
             DBfile = Path.Combine(Application.StartupPath, "data.db")
             If File.Exists(DBfile) Then
-                ' The connection fails at Open when the password is wrong, and that lands in the
-                ' Catch below.
+                ' A wrong password fails at the first read after Open, made here so that it lands
+                ' in the Catch below.
                 connect = New SQLiteConnection("Data Source=data.db;Version=3;Password=" & pwd & ";")
 
                 If connect.State = ConnectionState.Closed Then
                     connect.Open()
+                    Call New SQLiteCommand("SELECT count(*) FROM sqlite_master", connect).ExecuteScalar()
                 End If
 
             Else
