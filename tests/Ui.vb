@@ -21,6 +21,8 @@ Public Module Ui
     Public PickFile As String
 
     Public ReadOnly Folder As String = Application.StartupPath
+    ''' <summary>Files that the dialogs pick, kept out of the folder the dialogs open in.</summary>
+    Public ReadOnly Files As String = Directory.CreateDirectory(Path.Combine(Path.GetTempPath(), "mygunsafe-files")).FullName
 
     ''' <summary>The program's default form instances, as its own code names them.</summary>
     Friend ReadOnly Property App As Global.MyGunSafe.My.MyProject.MyForms
@@ -82,13 +84,16 @@ Public Module Ui
                 Messages.Add(CStr(Field(f, f.GetType(), "msgbox_text")))
                 Dim want As String = If(Answers.Count > 0, Answers.Dequeue(), Nothing)
                 Dim buttons = CType(Field(f, f.GetType(), "buttons"), Button()).Where(Function(b) b IsNot Nothing)
-                Click(If(buttons.FirstOrDefault(Function(b) b.Text.Replace("&", "") = want), buttons.First()))
+                Dim button As Button = If(buttons.FirstOrDefault(Function(b) b.Text.Replace("&", "") = want), buttons.First())
+                Pump.BeginInvoke(New MethodInvoker(Sub() Click(button)))
             End If
         Next
-        If PickFile IsNot Nothing AndAlso CType(Field(Dialog, GetType(CommonDialog), "form"), Form).Visible Then
+        Dim picker As Form = If(Dialog Is Nothing, Nothing, CType(Field(Dialog, GetType(CommonDialog), "form"), Form))
+        If PickFile IsNot Nothing AndAlso picker IsNot Nothing AndAlso picker.Visible Then
             CType(Field(Dialog, GetType(FileDialog), "fileNameComboBox"), ComboBox).Text = PickFile
             PickFile = Nothing
-            Click(Field(Dialog, GetType(FileDialog), "openSaveButton"))
+            Dim open As Object = Field(Dialog, GetType(FileDialog), "openSaveButton")
+            Pump.BeginInvoke(New MethodInvoker(Sub() Click(open)))
         End If
     End Sub
 
@@ -110,6 +115,7 @@ Public Module Ui
                 File.Delete(Path.Combine(Folder, "data.db"))
                 File.Delete(Path.Combine(Folder, "ColorLegend.ini"))
                 File.Delete(Path.Combine(Folder, "WepColorLegend.ini"))
+                Global.MyGunSafe.My.MySettings.Default.SoldGiftedLoaned = False
                 pwd = ""
                 inx = 0
                 ina = 0
@@ -121,6 +127,15 @@ Public Module Ui
                 Messages.Clear()
             End Sub)
     End Sub
+
+    ''' <summary>Makes a small JPEG in the test folder and returns its path.</summary>
+    Public Function MakeJpeg(name As String) As String
+        Dim file As String = Path.Combine(Files, name)
+        Using bmp As New Drawing.Bitmap(8, 8)
+            bmp.Save(file, Drawing.Imaging.ImageFormat.Jpeg)
+        End Using
+        Return file
+    End Function
 
     ''' <summary>Reads the first column of every row that sql returns, as text.</summary>
     Public Function Column(sql As String, ParamArray values() As Object) As List(Of String)
