@@ -218,34 +218,14 @@ Partial Public Class Form1
     End Sub
 
     Private Sub Button1_Click(sender As Object, e As EventArgs) Handles Button1.Click
-        Try
-            If MsgBox("Are you sure you want to ADD/EDIT this item '" & TextBox1.Text & "' ? ", MsgBoxStyle.YesNo, "Add/Edit") = MsgBoxResult.Yes Then
-                If TextBox1.Text <> "" Then
-                    ' Label16 holds the loaded weapon's id: empty means INSERT, anything else
-                    ' UPDATE of that id.
-                    Dim values() As Object = {TextBox1.Text, TextBox2.Text, TextBox3.Text, TextBox4.Text, CB1.Text, CB2.Text, TextBox5.Text,
-                        TextBox6.Text, DTP1.Value.ToString("yyyy/MM/dd"), TextBox8.Text, TextBox9.Text, TextBox10.Text, TextBox11.Text,
-                        CB3.Text, If(CheckBox1.Checked, 1, 0), Label16.Text}
-                    If Label16.Text <> "" Then
-                        ExecSQL("UPDATE `wep` SET `brand`=@p0,`model`=@p1,`serial`=@p2,`manual`=@p3,`caliber`=@p4,`action`=@p5,`blength`=@p6,`purchasep`=@p7,`purchased`=@p8,`tac`=@p9,`notes`=@p10,`purchasef`=@p11,`prate`=@p12,`wtype`=@p13,`soldgiftloan`=@p14 WHERE `id`=@p15;", values)
-                    Else
-                        ExecSQL("INSERT INTO `wep` (`brand`,`model`,`serial`,`manual`,`caliber`,`action`,`blength`,`purchasep`,`purchased`,`tac`,`notes`,`purchasef`,`prate`,`wtype`,`soldgiftloan`) VALUES (@p0,@p1,@p2,@p3,@p4,@p5,@p6,@p7,@p8,@p9,@p10,@p11,@p12,@p13,@p14);", values)
-                    End If
-                    Refreshme(inx, "Brand")
-                    If Label16.Text <> "" Then
-                        MsgBox("New Item has been Updated.", MsgBoxStyle.Exclamation, "Item Add/Update")
-                    Else
-                        MsgBox("New Item has been Added.", MsgBoxStyle.Exclamation, "Item Add/Update")
-                    End If
-                Else
-                    MsgBox("Manufacture must be present to continue.", MsgBoxStyle.Exclamation, "Information Needed")
-                End If
-            Else
-                MsgBox("Canceled!")
-            End If
-        Catch ex As Exception
-            MsgBox(ex.HResult & ", " & ex.Message, MsgBoxStyle.OkCancel, "Database error")
-        End Try
+        ' Label16 holds the loaded weapon's id: empty means INSERT, anything else UPDATE of that id.
+        If SaveRecord(TextBox1.Text, If(TextBox1.Text = "", "Manufacture must be present to continue.", ""), Label16.Text,
+                      "UPDATE `wep` SET `brand`=@p0,`model`=@p1,`serial`=@p2,`manual`=@p3,`caliber`=@p4,`action`=@p5,`blength`=@p6,`purchasep`=@p7,`purchased`=@p8,`tac`=@p9,`notes`=@p10,`purchasef`=@p11,`prate`=@p12,`wtype`=@p13,`soldgiftloan`=@p14 WHERE `id`=@p15;",
+                      "INSERT INTO `wep` (`brand`,`model`,`serial`,`manual`,`caliber`,`action`,`blength`,`purchasep`,`purchased`,`tac`,`notes`,`purchasef`,`prate`,`wtype`,`soldgiftloan`) VALUES (@p0,@p1,@p2,@p3,@p4,@p5,@p6,@p7,@p8,@p9,@p10,@p11,@p12,@p13,@p14);",
+                      TextBox1.Text, TextBox2.Text, TextBox3.Text, TextBox4.Text, CB1.Text, CB2.Text, TextBox5.Text, TextBox6.Text,
+                      DTP1.Value.ToString("yyyy/MM/dd"), TextBox8.Text, TextBox9.Text, TextBox10.Text, TextBox11.Text, CB3.Text, If(CheckBox1.Checked, 1, 0)) Then
+            Refreshme(inx, "Brand")
+        End If
     End Sub
 
     Private Sub Button2_Click(sender As Object, e As EventArgs) Handles Button2.Click
@@ -266,22 +246,10 @@ Partial Public Class Form1
     End Sub
 
     Private Sub Button3_Click(sender As Object, e As EventArgs) Handles Button3.Click
-        Try
-            If Label16.Text <> "" Then
-                If MsgBox("Are you sure you want to delete this record? '" & TextBox1.Text & "'", MsgBoxStyle.YesNo, "Delete Record") = MsgBoxResult.Yes Then
-                    ExecSQL("DELETE FROM `wep` WHERE `id`=@p0", Label16.Text)
-                    Button2_Click(Nothing, Nothing)
-                    Refreshme(inx, "Brand")
-                    MsgBox("Item Deleted successfully.", MsgBoxStyle.OkCancel, "Item Delete")
-                Else
-                    MsgBox("Canceled Delete.", MsgBoxStyle.OkCancel, "Item Delete")
-                End If
-            Else
-                MsgBox("Canceled Delete because no item was selected.", MsgBoxStyle.Exclamation, "Cancel Delete")
-            End If
-        Catch ex As Exception
-            MsgBox(ex.HResult & ", " & ex.Message, MsgBoxStyle.OkCancel, "Database error")
-        End Try
+        If DeleteRecord("wep", Label16.Text, TextBox1.Text) Then
+            Button2_Click(Nothing, Nothing)
+            Refreshme(inx, "Brand")
+        End If
     End Sub
 
     Private Sub Button4_Click(sender As Object, e As EventArgs) Handles Button4.Click, ToolStripMenuItem1.Click

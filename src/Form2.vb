@@ -57,18 +57,9 @@ Public Class Form2
     End Sub
 
     Private Sub Button2_Click(sender As Object, e As EventArgs) Handles Button2.Click
-        If ListBox1.SelectedItem Is Nothing Then
-            MsgBox("Canceled Delete because no item was selected.", MsgBoxStyle.Exclamation, "Cancel Delete")
-            Exit Sub
-        End If
-        If MsgBox("Are you sure you want to delete this record? '" & ListBox1.SelectedItem.Key & "'", MsgBoxStyle.YesNo, "Delete Record") = MsgBoxResult.Yes Then
-            Try
-                ExecSQL("DELETE FROM `" & ListTable & "` WHERE `id`=@p0", ListBox1.SelectedItem.Value)
-                Refreshme()
-                Form1.LoadCombos()
-            Catch ex As Exception
-                MsgBox(ex.HResult & ", " & ex.Message, MsgBoxStyle.OkCancel, "Database error")
-            End Try
+        If DeleteRecord(ListTable, If(ListBox1.SelectedItem Is Nothing, "", ListBox1.SelectedItem.Value), ListBox1.Text) Then
+            Refreshme()
+            Form1.LoadCombos()
         End If
     End Sub
 End Class

@@ -70,29 +70,13 @@ Public Class Form3
     End Sub
 
     Private Sub Button1_Click(sender As Object, e As EventArgs) Handles Button1.Click
-        Try
-            If MsgBox("Are you sure you want to ADD/EDIT this item '" & TextBox1.Text & "' ? ", MsgBoxStyle.YesNo, "Add/Edit") = MsgBoxResult.Yes Then
-                If TextBox1.Text <> "" And CB1.Text <> "" Then
-                    ' Label2 holds the loaded row's id: empty means INSERT, anything else UPDATE.
-                    Dim values() As Object = {CB1.Text, TextBox1.Text, CB2.Text, CB3.Text, TextBox2.Text, CB4.Text, TextBox3.Text,
-                        DTP1.Value.ToString("yyyy/MM/dd"), TextBox4.Text, Label2.Text}
-                    If Label2.Text <> "" Then
-                        ExecSQL("UPDATE `ammo` SET `caliber`=@p0,`brand`=@p1,`style`=@p2,`shotshell`=@p3,`weight`=@p4,`perbox`=@p5,`boxes`=@p6,`purchasedate`=@p7,`tac`=@p8 WHERE `id`=@p9;", values)
-                        MsgBox("New Item has been Updated.", MsgBoxStyle.Exclamation, "Item Add/Update")
-                    Else
-                        ExecSQL("INSERT INTO `ammo` (`caliber`,`brand`,`style`,`shotshell`,`weight`,`perbox`,`boxes`,`purchasedate`,`tac`) VALUES (@p0,@p1,@p2,@p3,@p4,@p5,@p6,@p7,@p8);", values)
-                        MsgBox("New Item has been Added.", MsgBoxStyle.Exclamation, "Item Add/Update")
-                    End If
-                    Refreshme(ina)
-                Else
-                    MsgBox("Manufacture and Caliber must be present to continue.", MsgBoxStyle.Exclamation, "Information Needed")
-                End If
-            Else
-                MsgBox("Canceled!")
-            End If
-        Catch ex As Exception
-            MsgBox(ex.HResult & ", " & ex.Message, MsgBoxStyle.OkCancel, "Database error")
-        End Try
+        ' Label2 holds the loaded row's id: empty means INSERT, anything else UPDATE.
+        If SaveRecord(TextBox1.Text, If(TextBox1.Text = "" Or CB1.Text = "", "Manufacture and Caliber must be present to continue.", ""), Label2.Text,
+                      "UPDATE `ammo` SET `caliber`=@p0,`brand`=@p1,`style`=@p2,`shotshell`=@p3,`weight`=@p4,`perbox`=@p5,`boxes`=@p6,`purchasedate`=@p7,`tac`=@p8 WHERE `id`=@p9;",
+                      "INSERT INTO `ammo` (`caliber`,`brand`,`style`,`shotshell`,`weight`,`perbox`,`boxes`,`purchasedate`,`tac`) VALUES (@p0,@p1,@p2,@p3,@p4,@p5,@p6,@p7,@p8);",
+                      CB1.Text, TextBox1.Text, CB2.Text, CB3.Text, TextBox2.Text, CB4.Text, TextBox3.Text, DTP1.Value.ToString("yyyy/MM/dd"), TextBox4.Text) Then
+            Refreshme(ina)
+        End If
     End Sub
 
     Private Sub Button2_Click(sender As Object, e As EventArgs) Handles Button2.Click
@@ -109,21 +93,9 @@ Public Class Form3
     End Sub
 
     Private Sub Button3_Click(sender As Object, e As EventArgs) Handles Button3.Click
-        Try
-            If Label2.Text <> "" Then
-                If MsgBox("Are you sure you want to delete this record? '" & TextBox1.Text & "'", MsgBoxStyle.YesNo, "Delete Record") = MsgBoxResult.Yes Then
-                    ExecSQL("DELETE FROM `ammo` WHERE `id`=@p0", Label2.Text)
-                    Button2_Click(Nothing, Nothing)
-                    Refreshme(ina)
-                    MsgBox("Item Deleted successfully.", MsgBoxStyle.OkCancel, "Item Delete")
-                Else
-                    MsgBox("Canceled Delete.", MsgBoxStyle.OkCancel, "Item Delete")
-                End If
-            Else
-                MsgBox("Canceled Delete because no item was selected.", MsgBoxStyle.Exclamation, "Cancel Delete")
-            End If
-        Catch ex As Exception
-            MsgBox(ex.HResult & ", " & ex.Message, MsgBoxStyle.OkCancel, "Database error")
-        End Try
+        If DeleteRecord("ammo", Label2.Text, TextBox1.Text) Then
+            Button2_Click(Nothing, Nothing)
+            Refreshme(ina)
+        End If
     End Sub
 End Class

@@ -63,27 +63,12 @@ Public Class GeneralNotes
     End Sub
 
     Private Sub Button1_Click(sender As Object, e As EventArgs) Handles Button1.Click
-        Try
-            If MsgBox("Are you sure you want to ADD/EDIT this item '" & TextBox1.Text & "' ? ", MsgBoxStyle.YesNo, "Add/Edit") = MsgBoxResult.Yes Then
-                If TextBox1.Text <> "" Then
-                    Dim values() As Object = {TextBox1.Text, TextBox2.Text, DTP1.Value.ToString("yyyy/MM/dd"), Label2.Text}
-                    If Label2.Text <> "" Then
-                        ExecSQL("UPDATE `GeneralNotes` SET `title`=@p0,`note`=@p1,`date`=@p2 WHERE `id`=@p3;", values)
-                        MsgBox("New Item has been Updated.", MsgBoxStyle.Exclamation, "Item Add/Update")
-                    Else
-                        ExecSQL("INSERT INTO `GeneralNotes` (`title`,`note`,`date`) VALUES (@p0,@p1,@p2);", values)
-                        MsgBox("New Item has been Added.", MsgBoxStyle.Exclamation, "Item Add/Update")
-                    End If
-                    Refreshme()
-                Else
-                    MsgBox("Title must be present to continue.", MsgBoxStyle.Exclamation, "Information Needed")
-                End If
-            Else
-                MsgBox("Canceled!")
-            End If
-        Catch ex As Exception
-            MsgBox(ex.HResult & ", " & ex.Message, MsgBoxStyle.OkCancel, "Database error")
-        End Try
+        If SaveRecord(TextBox1.Text, If(TextBox1.Text = "", "Title must be present to continue.", ""), Label2.Text,
+                      "UPDATE `GeneralNotes` SET `title`=@p0,`note`=@p1,`date`=@p2 WHERE `id`=@p3;",
+                      "INSERT INTO `GeneralNotes` (`title`,`note`,`date`) VALUES (@p0,@p1,@p2);",
+                      TextBox1.Text, TextBox2.Text, DTP1.Value.ToString("yyyy/MM/dd")) Then
+            Refreshme()
+        End If
     End Sub
 
     Private Sub Button2_Click(sender As Object, e As EventArgs) Handles Button2.Click
@@ -94,21 +79,9 @@ Public Class GeneralNotes
     End Sub
 
     Private Sub Button3_Click(sender As Object, e As EventArgs) Handles Button3.Click
-        Try
-            If Label2.Text <> "" Then
-                If MsgBox("Are you sure you want to delete this record? '" & TextBox1.Text & "'", MsgBoxStyle.YesNo, "Delete Record") = MsgBoxResult.Yes Then
-                    ExecSQL("DELETE FROM `GeneralNotes` WHERE `id`=@p0", Label2.Text)
-                    Button2_Click(Nothing, Nothing)
-                    Refreshme()
-                    MsgBox("Item Deleted successfully.", MsgBoxStyle.OkCancel, "Item Delete")
-                Else
-                    MsgBox("Canceled Delete.", MsgBoxStyle.OkCancel, "Item Delete")
-                End If
-            Else
-                MsgBox("Canceled Delete because no item was selected.", MsgBoxStyle.Exclamation, "Cancel Delete")
-            End If
-        Catch ex As Exception
-            MsgBox(ex.HResult & ", " & ex.Message, MsgBoxStyle.OkCancel, "Database error")
-        End Try
+        If DeleteRecord("GeneralNotes", Label2.Text, TextBox1.Text) Then
+            Button2_Click(Nothing, Nothing)
+            Refreshme()
+        End If
     End Sub
 End Class

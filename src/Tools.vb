@@ -70,27 +70,12 @@ Public Class Tools
     End Sub
 
     Private Sub Button1_Click(sender As Object, e As EventArgs) Handles Button1.Click
-        Try
-            If MsgBox("Are you sure you want to ADD/EDIT this item '" & TextBox1.Text & "' ? ", MsgBoxStyle.YesNo, "Add/Edit") = MsgBoxResult.Yes Then
-                If TextBox1.Text <> "" Then
-                    Dim values() As Object = {TextBox1.Text, TextBox2.Text, TextBox3.Text, TextBox4.Text, DTP1.Value.ToString("yyyy/MM/dd"), TextBox5.Text, Label2.Text}
-                    If Label2.Text <> "" Then
-                        ExecSQL("UPDATE `tools` SET `brand`=@p0,`model`=@p1,`description`=@p2,`serial`=@p3,`purchasedate`=@p4,`notes`=@p5 WHERE `id`=@p6;", values)
-                        MsgBox("New Item has been Updated.", MsgBoxStyle.Exclamation, "Item Add/Update")
-                    Else
-                        ExecSQL("INSERT INTO `tools` (`brand`,`model`,`description`,`serial`,`purchasedate`,`notes`) VALUES (@p0,@p1,@p2,@p3,@p4,@p5);", values)
-                        MsgBox("New Item has been Added.", MsgBoxStyle.Exclamation, "Item Add/Update")
-                    End If
-                    Refreshme()
-                Else
-                    MsgBox("Manufacture must be present to continue.", MsgBoxStyle.Exclamation, "Information Needed")
-                End If
-            Else
-                MsgBox("Canceled!")
-            End If
-        Catch ex As Exception
-            MsgBox(ex.HResult & ", " & ex.Message, MsgBoxStyle.OkCancel, "Database error")
-        End Try
+        If SaveRecord(TextBox1.Text, If(TextBox1.Text = "", "Manufacture must be present to continue.", ""), Label2.Text,
+                      "UPDATE `tools` SET `brand`=@p0,`model`=@p1,`description`=@p2,`serial`=@p3,`purchasedate`=@p4,`notes`=@p5 WHERE `id`=@p6;",
+                      "INSERT INTO `tools` (`brand`,`model`,`description`,`serial`,`purchasedate`,`notes`) VALUES (@p0,@p1,@p2,@p3,@p4,@p5);",
+                      TextBox1.Text, TextBox2.Text, TextBox3.Text, TextBox4.Text, DTP1.Value.ToString("yyyy/MM/dd"), TextBox5.Text) Then
+            Refreshme()
+        End If
     End Sub
 
     Private Sub Button2_Click(sender As Object, e As EventArgs) Handles Button2.Click
@@ -104,21 +89,9 @@ Public Class Tools
     End Sub
 
     Private Sub Button3_Click(sender As Object, e As EventArgs) Handles Button3.Click
-        Try
-            If Label2.Text <> "" Then
-                If MsgBox("Are you sure you want to delete this record? '" & TextBox1.Text & "'", MsgBoxStyle.YesNo, "Delete Record") = MsgBoxResult.Yes Then
-                    ExecSQL("DELETE FROM `tools` WHERE `id`=@p0", Label2.Text)
-                    Button2_Click(Nothing, Nothing)
-                    Refreshme()
-                    MsgBox("Item Deleted successfully.", MsgBoxStyle.OkCancel, "Item Delete")
-                Else
-                    MsgBox("Canceled Delete.", MsgBoxStyle.OkCancel, "Item Delete")
-                End If
-            Else
-                MsgBox("Canceled Delete because no item was selected.", MsgBoxStyle.Exclamation, "Cancel Delete")
-            End If
-        Catch ex As Exception
-            MsgBox(ex.HResult & ", " & ex.Message, MsgBoxStyle.OkCancel, "Database error")
-        End Try
+        If DeleteRecord("tools", Label2.Text, TextBox1.Text) Then
+            Button2_Click(Nothing, Nothing)
+            Refreshme()
+        End If
     End Sub
 End Class

@@ -100,4 +100,56 @@ Module connectsqlite
         connect.Close()
     End Sub
 
+    ''' <summary>
+    ''' Save as Form7 does it, for the other editors: asks, refuses with the message missing when
+    ''' it is not empty, then updates row id, or inserts when id is empty. The values are bound as
+    ''' @p0, @p1 and so on, with id after them for the update. Returns True when a row was written.
+    ''' </summary>
+    Public Function SaveRecord(name As String, missing As String, id As String, updateSql As String, insertSql As String, ParamArray values() As Object) As Boolean
+        Try
+            If MsgBox("Are you sure you want to ADD/EDIT this item '" & name & "' ? ", MsgBoxStyle.YesNo, "Add/Edit") = MsgBoxResult.Yes Then
+                If missing = "" Then
+                    If id <> "" Then
+                        ExecSQL(updateSql, values.Concat({id}).ToArray())
+                        MsgBox("New Item has been Updated.", MsgBoxStyle.Exclamation, "Item Add/Update")
+                    Else
+                        ExecSQL(insertSql, values)
+                        MsgBox("New Item has been Added.", MsgBoxStyle.Exclamation, "Item Add/Update")
+                    End If
+                    Return True
+                Else
+                    MsgBox(missing, MsgBoxStyle.Exclamation, "Information Needed")
+                End If
+            Else
+                MsgBox("Canceled!")
+            End If
+        Catch ex As Exception
+            MsgBox(ex.HResult & ", " & ex.Message, MsgBoxStyle.OkCancel, "Database error")
+        End Try
+        Return False
+    End Function
+
+    ''' <summary>
+    ''' Delete as Form7 does it: needs a loaded row id, asks, then deletes it from table. Returns
+    ''' True when the row was deleted.
+    ''' </summary>
+    Public Function DeleteRecord(table As String, id As String, name As String) As Boolean
+        Try
+            If id <> "" Then
+                If MsgBox("Are you sure you want to delete this record? '" & name & "'", MsgBoxStyle.YesNo, "Delete Record") = MsgBoxResult.Yes Then
+                    ExecSQL("DELETE FROM `" & table & "` WHERE `id`=@p0", id)
+                    MsgBox("Item Deleted successfully.", MsgBoxStyle.OkCancel, "Item Delete")
+                    Return True
+                Else
+                    MsgBox("Canceled Delete.", MsgBoxStyle.OkCancel, "Item Delete")
+                End If
+            Else
+                MsgBox("Canceled Delete because no item was selected.", MsgBoxStyle.Exclamation, "Cancel Delete")
+            End If
+        Catch ex As Exception
+            MsgBox(ex.HResult & ", " & ex.Message, MsgBoxStyle.OkCancel, "Database error")
+        End Try
+        Return False
+    End Function
+
 End Module
