@@ -46,8 +46,7 @@ Partial Public Class Form1
             LV1.GridLines = My.Settings.GL
             LV2.GridLines = My.Settings.GL
             CheckBox2.Checked = My.Settings.SoldGiftedLoaned
-            LoadCombos()
-            Refreshme(inx, "Brand")
+            If LoadCombos() Then Refreshme(inx, "Brand")
         Catch ex As Exception
             MsgBox(ex.Message)
         End Try
@@ -72,18 +71,20 @@ Partial Public Class Form1
 
     ''' <summary>
     ''' Fills the caliber, action and type boxes from their lookup tables. Form2 calls this after
-    ''' each change to a list.
+    ''' each change to a list. Returns False when the data could not be read, after Login is shown.
     ''' </summary>
-    Public Sub LoadCombos()
+    Public Function LoadCombos() As Boolean
         Try
             FillCombo(CB1, "Select `caliber` FROM `calibers` ORDER BY `caliber`")
             FillCombo(CB2, "Select `types` FROM `actiontypes` ORDER BY `types`")
             FillCombo(CB3, "Select `types` FROM `weptypes` ORDER BY `types`")
+            Return True
         Catch ex As Exception
             pwd = ""
             Login.Show()
+            Return False
         End Try
-    End Sub
+    End Function
 
     ''' <summary>
     ''' Lists the weapons ordered by orderBy, a column name that only the code passes, and
@@ -395,8 +396,7 @@ Partial Public Class Form1
     End Sub
 
     Private Sub UpdateToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles UpdateToolStripMenuItem.Click
-        LoadCombos()
-        Refreshme(inx, "Brand")
+        If LoadCombos() Then Refreshme(inx, "Brand")
     End Sub
 
     Private Sub ExitToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles ExitToolStripMenuItem.Click

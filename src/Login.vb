@@ -6,7 +6,6 @@ Public Class Login
     Private Sub Button1_Click(sender As Object, e As EventArgs) Handles Button1.Click
         pwd = TextBox1.Text
         Me.Close()
-        Form1.LoadCombos()
-        Form1.Refreshme(inx, "Brand")
+        If Form1.LoadCombos() Then Form1.Refreshme(inx, "Brand")
     End Sub
 End Class
