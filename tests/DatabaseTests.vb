@@ -90,6 +90,12 @@ Public Class DatabaseTests
                 Assert.Contains("tools.brand", missing)
                 Assert.DoesNotContain("ammo.caliber", missing)
 
+                ' A double-click asks before adding the one column.
+                App.MyCheckList.lv3.Items.Cast(Of ListViewItem).First(Function(i) i.SubItems(1).Text = "FPS").Selected = True
+                Answer("No")
+                Raise(App.MyCheckList.lv3, "OnDoubleClick")
+                Assert.Empty(Column("SELECT name FROM pragma_table_info('ammo') WHERE name='FPS'"))
+
                 ' The table check creates tools, then Execute adds the column.
                 Answer("OK", "OK")
                 Click(App.MyCheckList.Button3)
@@ -97,21 +103,8 @@ Public Class DatabaseTests
                 App.MyCheckList.lv3.Items.Cast(Of ListViewItem).Where(Function(i) i.Text <> "ammo").ToList().ForEach(Sub(i) i.Remove())
                 Answer("Yes", "OK")
                 Click(App.MyCheckList.Button2)
-                Assert.Equal({"0"}, Column("SELECT count(`FPS`) FROM `ammo`"))
+                Assert.Equal({"FPS"}, Column("SELECT name FROM pragma_table_info('ammo') WHERE name='FPS'"))
                 Assert.Equal({"0"}, Column("SELECT count(*) FROM `tools`"))
-            End Sub)
-    End Sub
-
-    <Fact>
-    Public Sub AlterTableAsksBeforeAddingTheColumn()
-        Run(Sub()
-                App.MyCheckList.Show()
-                Answer("No")
-                CheckData.AlterTable("calibers", "notes", "TEXT")
-                Assert.Empty(Column("SELECT name FROM pragma_table_info('calibers') WHERE name='notes'"))
-                Answer("Yes")
-                CheckData.AlterTable("calibers", "notes", "TEXT")
-                Assert.Equal({"notes"}, Column("SELECT name FROM pragma_table_info('calibers') WHERE name='notes'"))
             End Sub)
     End Sub
 End Class
