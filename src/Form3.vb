@@ -37,7 +37,8 @@ Public Class Form3
         AmmoUSE.Refreshme(LV1)
         If index >= 0 AndAlso index < LV1.Items.Count Then
             LV1.Items(index).Selected = True
-            LV1.Items(index).EnsureVisible()
+            ' A list that was never shown has no room to scroll in, and Mono throws there.
+            If LV1.Visible Then LV1.Items(index).EnsureVisible()
         End If
     End Sub
 

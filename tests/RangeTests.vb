@@ -5,15 +5,15 @@ Public Class RangeTests
         FreshStart()
         Run(Sub()
                 ExecSQL("INSERT INTO `wep` (`brand`,`model`,`serial`,`caliber`) VALUES ('Glock','19','S1','9mm')")
-                ExecSQL("INSERT INTO `ammo` (`caliber`,`brand`,`style`,`perbox`,`boxes`,`tac`,`weight`) VALUES ('9mm','Federal','FMJ','50','4','30','115')")
+                ExecSQL("INSERT INTO `ammo` (`caliber`,`brand`,`style`,`perbox`,`boxes`,`tac`,`weight`) VALUES ('9mm','Federal','FMJ','50','4','30','115'), ('9mm','Winchester','JHP','50','1','0','124')")
             End Sub)
     End Sub
 
     <Fact>
     Public Sub RangeVisitIsAddedEditedAndDeletedAndCountsAmmo()
         Run(Sub()
+                ' The Ammo window stays unopened until the visit is saved, as for a new user.
                 App.Form1.Show()
-                App.Form3.Show()
                 Click(App.Form1.Button4)
                 Dim range = App.Form7
                 Assert.True(range.Visible)
@@ -31,7 +31,10 @@ Public Class RangeTests
                 Answer("Yes", "OK")
                 Click(range.Button1)
                 Assert.Equal({"North|1|Federal|FMJ|20"}, Column("SELECT rangename || '|' || wid || '|' || ammobrand || '|' || style || '|' || tac2day FROM `range`"))
-                Assert.Equal({"50"}, Column("SELECT tac FROM ammo"))
+                Assert.Contains("New Item has been Added.", Messages)
+                Assert.Equal(1, range.LV1.Items.Count)
+                Assert.Equal({"50", "0"}, Column("SELECT tac FROM ammo ORDER BY id"))
+                App.Form3.Show()
                 Assert.Equal("50", App.Form3.LV1.Items(0).SubItems(7).Text)
 
                 ClickRow(range.LV1, 0)
@@ -39,7 +42,7 @@ Public Class RangeTests
                 Answer("Yes", "OK")
                 Click(range.Button1)
                 Assert.Equal({"South|1"}, Column("SELECT rangename || '|' || wid FROM `range`"))
-                Assert.Equal({"50"}, Column("SELECT tac FROM ammo"))
+                Assert.Equal({"50", "0"}, Column("SELECT tac FROM ammo ORDER BY id"))
 
                 Answer("Yes", "OK")
                 Click(range.Button3)
@@ -102,7 +105,6 @@ Public Class RangeTests
                 Assert.Equal(CInt(KnownColor.Red).ToString(), New IniFile(IO.Path.Combine(Folder, "ColorLegend.ini")).GetString("9MM", "BackColor", ""))
 
                 App.Form1.Show()
-                App.Form3.Show()
                 App.Form1.CheckBox3.Checked = True
                 Assert.Equal(Color.Red, App.Form3.LV1.Items(0).BackColor)
                 App.Form1.CheckBox3.Checked = False
