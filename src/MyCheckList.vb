@@ -239,7 +239,7 @@ Public Class MyCheckList
     Private Sub Button2_Click(sender As Object, e As EventArgs) Handles Button2.Click
         If MsgBox("You are about to write changes to your database...BACKUP YOUR DATA before executing changes..", MsgBoxStyle.YesNo, "WARNING") = MsgBoxResult.Yes Then
             Try
-                For Each item As ListViewItem In lv3.Items
+                For Each item As ListViewItem In lv3.Items.Cast(Of ListViewItem).ToList()
                     UpdateTables(item.Text, item.SubItems(1).Text, item.SubItems(2).Text)
                     ' The row leaves lv3 whether or not its ALTER succeeded, because UpdateTables
                     ' reports errors itself and does not pass them on.

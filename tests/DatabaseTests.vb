@@ -81,12 +81,13 @@ Public Class DatabaseTests
         Run(Sub()
                 ExecSQL("DROP TABLE `tools`")
                 ExecSQL("ALTER TABLE `ammo` RENAME TO `ammo_old`")
-                ExecSQL("CREATE TABLE `ammo` AS SELECT `id`, `caliber`, `style`, `perbox`, `boxes`, `weight`, `brand`, `cost`, `purchasedate`, `purchasedfrom`, `tac`, `notes`, `roundcost`, `shotshell`, `+p`, `receipt` FROM `ammo_old`")
+                ExecSQL("CREATE TABLE `ammo` AS SELECT `id`, `caliber`, `style`, `perbox`, `boxes`, `weight`, `brand`, `cost`, `purchasedate`, `purchasedfrom`, `tac`, `roundcost`, `shotshell`, `+p`, `receipt` FROM `ammo_old`")
                 App.MyCheckList.Show()
                 Answer("OK")
                 Click(App.MyCheckList.Button1)
                 Dim missing = App.MyCheckList.lv3.Items.Cast(Of ListViewItem).Select(Function(i) i.Text & "." & i.SubItems(1).Text).ToList()
                 Assert.Contains("ammo.FPS", missing)
+                Assert.Contains("ammo.notes", missing)
                 Assert.Contains("tools.brand", missing)
                 Assert.DoesNotContain("ammo.caliber", missing)
 
@@ -96,14 +97,15 @@ Public Class DatabaseTests
                 Raise(App.MyCheckList.lv3, "OnDoubleClick")
                 Assert.Empty(Column("SELECT name FROM pragma_table_info('ammo') WHERE name='FPS'"))
 
-                ' The table check creates tools, then Execute adds the column.
+                ' The table check creates tools, then Execute adds both columns.
                 Answer("OK", "OK")
                 Click(App.MyCheckList.Button3)
                 Assert.Contains("Table tools not found", Messages)
                 App.MyCheckList.lv3.Items.Cast(Of ListViewItem).Where(Function(i) i.Text <> "ammo").ToList().ForEach(Sub(i) i.Remove())
                 Answer("Yes", "OK")
                 Click(App.MyCheckList.Button2)
-                Assert.Equal({"FPS"}, Column("SELECT name FROM pragma_table_info('ammo') WHERE name='FPS'"))
+                Assert.Empty(App.MyCheckList.lv3.Items)
+                Assert.Equal({"notes", "FPS"}, Column("SELECT name FROM pragma_table_info('ammo') WHERE name IN ('FPS', 'notes')"))
                 Assert.Equal({"0"}, Column("SELECT count(*) FROM `tools`"))
             End Sub)
     End Sub
