@@ -263,6 +263,7 @@ Partial Public Class Form1
             OtherPDFs.Label2.Text = TextBox2.Text
             OtherPDFs.Label3.Text = TextBox3.Text
             OtherPDFs.Show()
+            OtherPDFs.Refreshme()
         Else
             MsgBox("No weapon chosen..", MsgBoxStyle.OkOnly, "INFO")
         End If

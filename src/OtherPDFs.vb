@@ -37,7 +37,7 @@ Public Class OtherPDFs
         End With
         Refreshme()
     End Sub
-    Private Sub Refreshme()
+    Public Sub Refreshme()
         Try
             connectSQLite.Connection()
             connectSQLite.SQLcommand = connectSQLite.connect.CreateCommand()

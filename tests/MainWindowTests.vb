@@ -225,15 +225,25 @@ Public Class MainWindowTests
                 Dim pdfs = App.OtherPDFs
                 Assert.Equal("Beretta", pdfs.Label1.Text)
                 Dialog = pdfs.OFD1
+                For Each n As Integer In {1, 2}
+                    PickFile = pdf
+                    Click(pdfs.Button1)
+                Next
+                Assert.Equal(2, pdfs.LV1.Items.Count)
+                Assert.Equal("warranty.pdf", pdfs.LV1.Items(0).SubItems(1).Text)
+
+                ' With the window still open, the next weapon's own list shows.
+                ClickRow(main.LV1, 1)
+                Click(main.Button5)
+                Assert.Equal("Colt", pdfs.Label1.Text)
+                Assert.Equal(0, pdfs.LV1.Items.Count)
                 PickFile = pdf
                 Click(pdfs.Button1)
                 Assert.Equal(1, pdfs.LV1.Items.Count)
-                Assert.Equal("warranty.pdf", pdfs.LV1.Items(0).SubItems(1).Text)
-                pdfs.Close()
-
-                ClickRow(main.LV1, 1)
+                Assert.Equal({"1|2", "2|1"}, Column("SELECT tabid || '|' || count(*) FROM otherpdfs GROUP BY tabid"))
+                ClickRow(main.LV1, 0)
                 Click(main.Button5)
-                Assert.Equal(0, App.OtherPDFs.LV1.Items.Count)
+                Assert.Equal(2, pdfs.LV1.Items.Count)
             End Sub)
     End Sub
 
