@@ -291,7 +291,7 @@ Partial Public Class Form1
                     IO.Directory.CreateDirectory(Application.StartupPath & "\temp")
                 End If
                 IO.File.WriteAllBytes(Application.StartupPath & "\temp\temp.pdf", pdf)
-                Process.Start(Application.StartupPath & "\temp\temp.pdf")
+                OpenFile(Application.StartupPath & "\temp\temp.pdf")
             Else
                 OFD1.Filter = "PDF Files|*.pdf"
                 OFD1.FileName = ""

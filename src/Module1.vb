@@ -253,6 +253,18 @@ Module Module1
 
     End Function
 
+    ''' <summary>
+    ''' Opens file in the program associated with its type; on Unix that is xdg-open, to which
+    ''' Mono's Process.Start does not hand documents.
+    ''' </summary>
+    Public Sub OpenFile(file As String)
+        If Environment.OSVersion.Platform = PlatformID.Unix Then
+            Process.Start(New ProcessStartInfo("xdg-open", """" & file.Replace("\", "/") & """") With {.UseShellExecute = False})
+        Else
+            Process.Start(file)
+        End If
+    End Sub
+
     Public Function Colors(ByVal LV As ListView)
         On Error Resume Next
         Dim icount As Integer

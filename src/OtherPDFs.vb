@@ -132,7 +132,7 @@ Public Class OtherPDFs
             fs.Close()
 
             ' Passing a file path starts the program associated with .pdf files.
-            System.Diagnostics.Process.Start(Application.StartupPath & "\temp\temp.pdf")
+            OpenFile(Application.StartupPath & "\temp\temp.pdf")
             connectSQLite.SQLcommand.Dispose()
             connectSQLite.connect.Close()
         Catch ex As Exception

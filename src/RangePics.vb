@@ -247,9 +247,9 @@ Public Class RangePics
             End If
             ' The same temp file is overwritten on every double-click. If PBX has no image, the
             ' exception is caught and its HResult is shown.
-            PBX.Image.Save(Application.StartupPath + "\temp\temp.jpg", System.Drawing.Imaging.ImageFormat.Jpeg)
+            PBX.Image.Save(IO.Path.Combine(Application.StartupPath, "temp", "temp.jpg"), System.Drawing.Imaging.ImageFormat.Jpeg)
             ' Opens the saved copy in the program Windows has associated with .jpg files.
-            Process.Start(Application.StartupPath + "\temp\temp.jpg")
+            OpenFile(Application.StartupPath + "\temp\temp.jpg")
         Catch ex As Exception
             MsgBox(ex.HResult.ToString, MsgBoxStyle.OkCancel, "Error")
         End Try

@@ -200,10 +200,15 @@ Public Class MainWindowTests
                 File.Delete(opened)
                 Click(main.ToolStripMenuItem9)
                 Assert.Equal("%PDF-1.4 manual", File.ReadAllText(opened))
+                Assert.Equal(opened, ViewerFile())
 
                 PickFile = pdf
                 Click(main.Button6)
                 Assert.Equal({"15"}, Column("SELECT length(receipt) FROM wep"))
+                File.Delete(opened)
+                Raise(main.TextBox10, "OnDoubleClick")
+                Assert.Equal("%PDF-1.4 manual", File.ReadAllText(opened))
+                Assert.Equal(opened, ViewerFile())
             End Sub)
     End Sub
 
@@ -231,6 +236,9 @@ Public Class MainWindowTests
                 Next
                 Assert.Equal(2, pdfs.LV1.Items.Count)
                 Assert.Equal("warranty.pdf", pdfs.LV1.Items(0).SubItems(1).Text)
+                ClickRow(pdfs.LV1, 0, "OnDoubleClick")
+                Assert.Equal("%PDF-1.4 warranty", File.ReadAllText(Path.Combine(Folder, "temp", "temp.pdf")))
+                Assert.Equal(Path.Combine(Folder, "temp", "temp.pdf"), ViewerFile())
 
                 ' With the window still open, the next weapon's own list shows.
                 ClickRow(main.LV1, 1)

@@ -84,6 +84,11 @@ Public Class RangeTests
                 pics.PBX.Image = Nothing
                 Click(pics.PB2)
                 Assert.NotNull(pics.PBX.Image)
+                Dim jpg As String = IO.Path.Combine(Folder, "temp", "temp.jpg")
+                IO.File.Delete(jpg)
+                Raise(pics.PBX, "OnDoubleClick")
+                Assert.True(IO.File.Exists(jpg))
+                Assert.Equal(jpg, ViewerFile())
 
                 Answer("Yes", "OK")
                 Click(pics.Button2)

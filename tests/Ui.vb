@@ -137,6 +137,18 @@ Public Module Ui
         Return file
     End Function
 
+    ''' <summary>The file the program last handed to xdg-open (run.sh's stand-in), waiting for it.</summary>
+    Public Function ViewerFile() As String
+        Dim note As String = Path.Combine(Folder, "viewer", "opened")
+        For i As Integer = 1 To 100
+            If File.Exists(note) AndAlso File.ReadAllText(note) <> "" Then Exit For
+            Thread.Sleep(50)
+        Next
+        Dim result As String = File.ReadAllText(note).Trim()
+        File.Delete(note)
+        Return result
+    End Function
+
     ''' <summary>Reads the first column of every row that sql returns, as text.</summary>
     Public Function Column(sql As String, ParamArray values() As Object) As List(Of String)
         Dim result As New List(Of String)

@@ -6,6 +6,9 @@ cd "$(dirname "$0")"
 dotnet build MyGunSafe.Tests.vbproj -c Release -nologo -v q || { echo "0 passed, 1 failed"; exit 1; }
 cd bin/Release
 export MONO_IOMAP=all
+# A stand-in xdg-open notes the file the program opens in viewer/opened, so no viewer is left running.
+mkdir -p viewer && printf '#!/bin/sh\necho "$1" > "$(dirname "$0")/opened"\n' > viewer/xdg-open && chmod +x viewer/xdg-open
+export PATH="$PWD/viewer:$PATH"
 xvfb-run -a -s "-screen 0 1600x1000x24" mono xunit.console.exe MyGunSafe.Tests.dll -noappdomain -parallel none 2>&1 | tee /tmp/xunit.out
 total=$(grep -o 'Total: [0-9]*' /tmp/xunit.out | tail -1 | grep -o '[0-9]*')
 failed=$(grep -o 'Failed: [0-9]*' /tmp/xunit.out | tail -1 | grep -o '[0-9]*')
