@@ -262,8 +262,9 @@ Partial Public Class Form1
             OtherPDFs.Label1.Text = TextBox1.Text
             OtherPDFs.Label2.Text = TextBox2.Text
             OtherPDFs.Label3.Text = TextBox3.Text
+            ' Load lists the PDFs on first opening; an open window is listed again for this weapon.
+            If OtherPDFs.Visible Then OtherPDFs.Refreshme()
             OtherPDFs.Show()
-            OtherPDFs.Refreshme()
         Else
             MsgBox("No weapon chosen..", MsgBoxStyle.OkOnly, "INFO")
         End If

@@ -247,9 +247,10 @@ Public Class RangePics
             End If
             ' The same temp file is overwritten on every double-click. If PBX has no image, the
             ' exception is caught and its HResult is shown.
-            PBX.Image.Save(IO.Path.Combine(Application.StartupPath, "temp", "temp.jpg"), System.Drawing.Imaging.ImageFormat.Jpeg)
-            ' Opens the saved copy in the program Windows has associated with .jpg files.
-            OpenFile(Application.StartupPath + "\temp\temp.jpg")
+            Dim jpg As String = IO.Path.Combine(Application.StartupPath, "temp", "temp.jpg")
+            PBX.Image.Save(jpg, System.Drawing.Imaging.ImageFormat.Jpeg)
+            ' Opens the saved copy in the program associated with .jpg files.
+            OpenFile(jpg)
         Catch ex As Exception
             MsgBox(ex.HResult.ToString, MsgBoxStyle.OkCancel, "Error")
         End Try
