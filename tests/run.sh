@@ -6,6 +6,9 @@ cd "$(dirname "$0")"
 dotnet build MyGunSafe.Tests.vbproj -c Release -nologo -v q || { echo "0 passed, 1 failed"; exit 1; }
 cd bin/Release
 export MONO_IOMAP=all
+# A home of their own: Mono's file dialog remembers its last folder there, and hangs when that
+# folder is gone.
+export HOME="$PWD/home"
 # A stand-in xdg-open notes the file the program opens in viewer/opened, so no viewer is left running.
 mkdir -p viewer && printf '#!/bin/sh\necho "$1" > "$(dirname "$0")/opened"\n' > viewer/xdg-open && chmod +x viewer/xdg-open
 export PATH="$PWD/viewer:$PATH"
