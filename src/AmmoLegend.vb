@@ -55,9 +55,9 @@ Public Class AmmoLegend
         ' Each caliber is its own INI section; these key names must match the ones Button1_Click
         ' writes.
         With New IniFile(Application.StartupPath + "\ColorLegend.ini")
-            backcolor = .GetString(Label1.Text, "backcolor", "White")
+            backcolor = .GetString(Label1.Text, "backcolor", CStr(KnownColor.White))
             backcolornam = .GetString(Label1.Text, "backcolorname", "White")
-            forecolor = .GetString(Label1.Text, "forecolor", "Black")
+            forecolor = .GetString(Label1.Text, "forecolor", CStr(KnownColor.Black))
             forecolornam = .GetString(Label1.Text, "forecolorname", "Black")
         End With
         Try

@@ -4,12 +4,12 @@ Imports System.Windows.Forms.ListView
 
 Public Class AmmoUSE
     Shared Sub Refreshme(LV1 As ListView)
+        Dim dr As SQLiteDataReader = Nothing
         Try
             LV1.Items.Clear()
             Connection()
             SQLcommand = connect.CreateCommand
             SQLcommand.CommandText = "Select * FROM `ammo` ORDER BY `caliber`, `brand`, `style`, `shotshell`"
-            Dim dr As SQLiteDataReader
             dr = SQLcommand.ExecuteReader
             LV1.Items.Clear
             Do While dr.Read
@@ -44,6 +44,8 @@ Public Class AmmoUSE
                 Colors(LV1)
             End If
         Catch ex As Exception
+            If dr IsNot Nothing Then dr.Close()
+            MsgBox(ex.Message)
         End Try
     End Sub
 

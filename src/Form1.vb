@@ -291,8 +291,10 @@ Partial Public Class Form1
                 If Not IO.Directory.Exists(Application.StartupPath & "\temp") Then
                     IO.Directory.CreateDirectory(Application.StartupPath & "\temp")
                 End If
-                IO.File.WriteAllBytes(Application.StartupPath & "\temp\temp.pdf", pdf)
-                OpenFile(Application.StartupPath & "\temp\temp.pdf")
+                ' A temp file of its own for each stored PDF, as in OtherPDFs.
+                Dim temp As String = Application.StartupPath & "\temp\" & column & sID & ".pdf"
+                IO.File.WriteAllBytes(temp, pdf)
+                OpenFile(temp)
             Else
                 OFD1.Filter = "PDF Files|*.pdf"
                 OFD1.FileName = ""

@@ -15,6 +15,8 @@ Public Class Form7
         e.Graphics.FillRectangle(Brushes.LightGray, e.Bounds)
         Dim f As New Font("Consolas", 12, FontStyle.Bold)
         e.Graphics.DrawString(e.Header.Text, f, Brushes.Black, e.Bounds, sf)
+        f.Dispose()
+        sf.Dispose()
     End Sub
 
     ''' <summary>
@@ -112,16 +114,16 @@ Public Class Form7
         PB4.Enabled = True
         PB5.Enabled = True
 
-
+        Dim rdr As SQLiteDataReader = Nothing
         Try
             ' Column 0 is the hidden ID column (width 0). With no selected row, SelectedItems(0)
-            ' throws and the empty Catch ignores the click.
+            ' throws and the Catch ignores the click.
             Xid = LV1.SelectedItems(0).Text
             Connection()
             SQLcommand = connect.CreateCommand
             SQLcommand.CommandText = "Select * FROM range WHERE ID=@id"
             SQLcommand.Parameters.AddWithValue("@id", LV1.SelectedItems(0).Text)
-            Dim rdr As SQLiteDataReader = SQLcommand.ExecuteReader()
+            rdr = SQLcommand.ExecuteReader()
             ' If several rows matched, the last one read would fill the fields.
             While rdr.Read()
                 Label2.Text = rdr("id").ToString
@@ -172,7 +174,8 @@ Public Class Form7
             GetNewID()
 
         Catch ex As Exception
-
+            If rdr IsNot Nothing Then rdr.Close()
+            connect.Close()
         End Try
     End Sub
 
@@ -327,7 +330,7 @@ Public Class Form7
                     wid = wid.Replace(" ", "")
                     ' Label2 holds the loaded record's id and decides the mode: empty means
                     ' INSERT, anything else means UPDATE of that id. Only LV1_Click fills it and
-                    ' only New empties it, so after an insert it stays empty and a second Save
+                    ' New and Delete empty it, so after an insert it stays empty and a second Save
                     ' adds another row.
                     If Label2.Text <> "" Then
                         SQLcommand.CommandText = "UPDATE `range` SET `rangename`=@rangename,`date`=@date,`weapon`=@weapon,`model`=@model,`serial`=@serial,`caliber`=@caliber,`tac2day`=@tac2day,`weight`=@weight,`wid`=@wid,`ammobrand`=@ammobrand,`style`=@style WHERE `id`=@id;"
@@ -336,9 +339,9 @@ Public Class Form7
                         SQLcommand.CommandText = "INSERT INTO `range` (`rangename`,`date`,`weapon`,`model`,`serial`,`caliber`,`tac2day`,`weight`,`wid`,`ammobrand`,`style`) VALUES (@rangename,@date,@weapon,@model,@serial,@caliber,@tac2day,@weight,@wid,@ammobrand,@style);"
                     End If
                     SQLcommand.Parameters.AddWithValue("@rangename", TextBox1.Text)
-                    ' Uses the same pattern as DTP1's custom format, because LV1_Click assigns
-                    ' this stored text straight back to DTP1.Value.
-                    SQLcommand.Parameters.AddWithValue("@date", DTP1.Value.ToString("yyyy/MM/dd hh:mm:ss tt"))
+                    ' A 24-hour clock, so the list's ORDER BY date keeps visits of one day in order.
+                    ' LV1_Click assigns this stored text straight back to DTP1.Value.
+                    SQLcommand.Parameters.AddWithValue("@date", DTP1.Value.ToString("yyyy/MM/dd HH:mm:ss"))
                     SQLcommand.Parameters.AddWithValue("@weapon", wid)
                     SQLcommand.Parameters.AddWithValue("@model", CB3.Text)
                     SQLcommand.Parameters.AddWithValue("@serial", CB4.Text)
@@ -358,8 +361,8 @@ Public Class Form7
                     'Update ammo
                     If Label2.Text = "" Then
                         ' Val reads leading digits and treats blank as 0, so "12 rds" counts as 12
-                        ' and an empty field as 0. AmmoCount and AmmoID are never set in this
-                        ' form; Button4 opens AmmoUSE.
+                        ' and an empty field as 0. AmmoCount and AmmoID come from the pick in
+                        ' AmmoUSE (Button4); AmmoCount then follows the count written here.
                         tac = Val(AmmoCount) + Val(TextBox5.Text)
 
                         Connection()
@@ -371,6 +374,7 @@ Public Class Form7
                         SQLcommand.ExecuteNonQuery()
                         SQLcommand.Dispose()
                         connect.Close()
+                        AmmoCount = tac
                         ' Refreshes the ammo view on Form3 so it shows the changed count.
                         Form3.Refreshme(0)
                     End If
@@ -466,6 +470,7 @@ Public Class Form7
                     connect.Close()
 
                     RefreshMe()
+                    Label2.Text = ""
                     TextBox1.Clear()
                     TextBox4.Clear()
                     CB1.Text = ""
@@ -633,6 +638,7 @@ Public Class Form7
             ' Val of an empty CB5 gives 0.
             xWid = Val(CB5.Text)
         Catch ex As Exception
+            connect.Close()
         End Try
     End Sub
 
@@ -675,6 +681,7 @@ Public Class Form7
             xWid = Val(CB5.Text)
         Catch ex As Exception
             ' Leaves xWid unchanged when the lookup fails.
+            connect.Close()
             Exit Sub
         End Try
         xWid = Val(CB5.Text)

@@ -19,6 +19,8 @@ Public Class OtherPDFs
         e.Graphics.FillRectangle(Brushes.LightGray, e.Bounds)
         Dim font1 As New Drawing.Font("Segoe UI", 10, FontStyle.Bold)
         e.Graphics.DrawString(e.Header.Text, font1, Drawing.Brushes.Black, e.Bounds, sf)
+        font1.Dispose()
+        sf.Dispose()
     End Sub
     Private Sub LV1_DrawItem(ByVal sender As Object, ByVal e As System.Windows.Forms.DrawListViewItemEventArgs) Handles LV1.DrawItem
         ' The list is owner-drawn, so rows and cells are left to default drawing and only the
@@ -38,13 +40,14 @@ Public Class OtherPDFs
         Refreshme()
     End Sub
     Public Sub Refreshme()
+        Dim rdr As SQLiteDataReader = Nothing
         Try
             connectSQLite.Connection()
             connectSQLite.SQLcommand = connectSQLite.connect.CreateCommand()
             connectSQLite.SQLcommand.CommandText = ("Select `id`,`description`,`tabid` FROM `otherpdfs` Where `tabid`=@tabid ORDER BY `id`")
             ' The tab id is bound as text here and on insert, so listed rows match inserted ones.
             connectSQLite.SQLcommand.Parameters.AddWithValue("tabid", CStr(sID))
-            Dim rdr As SQLiteDataReader = connectSQLite.SQLcommand.ExecuteReader()
+            rdr = connectSQLite.SQLcommand.ExecuteReader()
             LV1.Items.Clear()
             Do While rdr.Read
                 Dim lvitem As New ListViewItem
@@ -57,6 +60,8 @@ Public Class OtherPDFs
             connectSQLite.SQLcommand.Dispose()
             connectSQLite.connect.Close()
         Catch ex As Exception
+            If rdr IsNot Nothing Then rdr.Close()
+            connectSQLite.connect.Close()
             MsgBox(ex.HResult & " " & ex.Message)
         End Try
     End Sub
@@ -101,6 +106,7 @@ Public Class OtherPDFs
                 MsgBox("Canceled.")
             End If
         Catch ex As Exception
+            Cursor = Cursors.Default
             MsgBox("There was a problem adding the PDF file." & vbCrLf & ex.Message, MsgBoxStyle.OkCancel, "Save error.")
         End Try
         ' The list reloads after every attempt, including a cancelled or failed one.
@@ -122,20 +128,24 @@ Public Class OtherPDFs
             Dim exist = connectSQLite.SQLcommand.ExecuteScalar()
             If IsDBNull(exist) Then
                 MsgBox("No receipt found..")
+                connectSQLite.SQLcommand.Dispose()
+                connectSQLite.connect.Close()
                 Exit Sub
             End If
             Dim pdf() As Byte = connectSQLite.SQLcommand.ExecuteScalar
-            ' One fixed temp file is reused, and FileMode.Create truncates it on each open. If the
-            ' viewer still holds it open, the write fails and the message below is shown.
-            Dim fs As New FileStream(Application.StartupPath & "\temp\temp.pdf", FileMode.Create)
-            fs.Write(pdf, 0, pdf.Length)
-            fs.Close()
+            ' Each stored PDF has a temp file of its own, named by its id, so one still held open
+            ' by the viewer does not stop another from opening. FileMode.Create truncates it.
+            Dim temp As String = Application.StartupPath & "\temp\otherpdfs" & LV1.SelectedItems(0).Text & ".pdf"
+            Using fs As New FileStream(temp, FileMode.Create)
+                fs.Write(pdf, 0, pdf.Length)
+            End Using
 
             ' Passing a file path starts the program associated with .pdf files.
-            OpenFile(Application.StartupPath & "\temp\temp.pdf")
+            OpenFile(temp)
             connectSQLite.SQLcommand.Dispose()
             connectSQLite.connect.Close()
         Catch ex As Exception
+            connectSQLite.connect.Close()
             MsgBox(ex.Message)
         End Try
     End Sub

@@ -74,9 +74,14 @@ Public Class RangePics
             .Filter = "Image (*.jpg)|*.jpg|All Files|*.*"
         }
         If theDialog.ShowDialog() = DialogResult.OK Then
-            Dim bmp As Bitmap = Image.FromFile(theDialog.FileName)
+            Dim bmp As Bitmap
+            ' A copy, so the picked file is not kept locked while the picture is shown.
+            Using img As Image = Image.FromFile(theDialog.FileName)
+                bmp = New Bitmap(img)
+            End Using
             ' The Base64 JPEG is kept in xfile until Save writes it to the slot picked by PicNum.
             xfile = ImageToBase64(bmp, Imaging.ImageFormat.Jpeg)
+            If PBX.Image IsNot Nothing Then PBX.Image.Dispose()
             PBX.Image = bmp
             Label1.Text = "Picture " & PicNum.ToString & " selected"
         End If
@@ -89,6 +94,10 @@ Public Class RangePics
     End Sub
 
     Private Sub Button3_Click(sender As Object, e As EventArgs) Handles Button3.Click
+        If PicNum = 0 Then
+            MsgBox("No Picture chosen..", MsgBoxStyle.OkOnly, "INFO")
+            Exit Sub
+        End If
         Dim targetfield As String = "Pic" & PicNum.ToString
         Call Connection()
         SQLcommand = connect.CreateCommand
@@ -135,6 +144,10 @@ Public Class RangePics
     Private Sub Button2_Click(sender As Object, e As EventArgs) Handles Button2.Click
         ' Like Save, this targets the column for the last clicked thumbnail, so PicNum must be 1
         ' to 5 here.
+        If PicNum = 0 Then
+            MsgBox("No Picture chosen..", MsgBoxStyle.OkOnly, "INFO")
+            Exit Sub
+        End If
         Dim targetfield As String = "Pic" & PicNum.ToString
         Dim _msg As DialogResult = MsgBox("Are you sure you want to delete this picture? ", MsgBoxStyle.YesNo, "Delete Picture")
         If _msg = MsgBoxResult.Yes Then

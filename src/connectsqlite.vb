@@ -20,7 +20,7 @@ Module connectsqlite
             If File.Exists(DBfile) Then
                 ' A wrong password fails at the first read after Open, made here so that it lands
                 ' in the Catch below.
-                connect = New SQLiteConnection("Data Source=data.db;Version=3;Password=" & pwd & ";")
+                connect = New SQLiteConnection(New SQLiteConnectionStringBuilder With {.DataSource = DBfile, .Version = 3, .Password = pwd}.ToString)
 
                 If connect.State = ConnectionState.Closed Then
                     connect.Open()
@@ -56,6 +56,7 @@ Module connectsqlite
             End If
 
         Catch ex As Exception
+            progress.Close()
             Form4.Cursor = Cursors.Default
             Form4.PB1.Visible = False
             Form4.PB1.Value = 0

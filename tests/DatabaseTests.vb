@@ -15,6 +15,14 @@ Public Class DatabaseTests
                 Dim tables = Column("SELECT name FROM sqlite_master WHERE type='table' AND name NOT LIKE 'sqlite_%' ORDER BY name")
                 Assert.Equal({"accessories", "acclist", "actiontypes", "ammo", "boxcount", "bullet", "calibers", "GeneralNotes",
                               "maintenance", "otherpdfs", "range", "shotgun", "structure", "tools", "wep", "weptypes"}.OrderBy(Function(t) t), tables.OrderBy(Function(t) t))
+
+                ' Started from another folder, the program lists the data.db beside it.
+                ExecSQL("INSERT INTO `wep` (`brand`) VALUES (@p0)", "Colt")
+                File.Delete(Path.Combine(Files, "data.db"))
+                Directory.SetCurrentDirectory(Files)
+                App.Form1.Show()
+                Assert.Equal("Weapons: 1", App.Form1.Label18.Text)
+                Assert.False(File.Exists(Path.Combine(Files, "data.db")))
             End Sub)
     End Sub
 

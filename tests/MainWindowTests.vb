@@ -196,7 +196,7 @@ Public Class MainWindowTests
                 Assert.Equal({"manual.pdf|15"}, Column("SELECT manual || '|' || length(pdf) FROM wep"))
                 Assert.Equal({""}, Column("SELECT ifnull(receipt, '') FROM wep"))
 
-                Dim opened As String = Path.Combine(Folder, "temp", "temp.pdf")
+                Dim opened As String = Path.Combine(Folder, "temp", "pdf1.pdf")
                 File.Delete(opened)
                 Click(main.ToolStripMenuItem9)
                 Assert.Equal("%PDF-1.4 manual", File.ReadAllText(opened))
@@ -205,8 +205,11 @@ Public Class MainWindowTests
                 PickFile = pdf
                 Click(main.Button6)
                 Assert.Equal({"15"}, Column("SELECT length(receipt) FROM wep"))
-                File.Delete(opened)
-                Raise(main.TextBox10, "OnDoubleClick")
+                ' The receipt opens while the viewer still holds the manual open.
+                Using viewer As New FileStream(opened, FileMode.Open, FileAccess.Read, FileShare.Read)
+                    Raise(main.TextBox10, "OnDoubleClick")
+                End Using
+                opened = Path.Combine(Folder, "temp", "receipt1.pdf")
                 Assert.Equal("%PDF-1.4 manual", File.ReadAllText(opened))
                 Assert.Equal(opened, ViewerFile())
             End Sub)
@@ -237,8 +240,15 @@ Public Class MainWindowTests
                 Assert.Equal(2, pdfs.LV1.Items.Count)
                 Assert.Equal("warranty.pdf", pdfs.LV1.Items(0).SubItems(1).Text)
                 ClickRow(pdfs.LV1, 0, "OnDoubleClick")
-                Assert.Equal("%PDF-1.4 warranty", File.ReadAllText(Path.Combine(Folder, "temp", "temp.pdf")))
-                Assert.Equal(Path.Combine(Folder, "temp", "temp.pdf"), ViewerFile())
+                Dim opened As String = Path.Combine(Folder, "temp", "otherpdfs1.pdf")
+                Assert.Equal("%PDF-1.4 warranty", File.ReadAllText(opened))
+                Assert.Equal(opened, ViewerFile())
+                ' The second PDF opens while the viewer still holds the first open.
+                pdfs.LV1.Items(0).Selected = False
+                Using viewer As New FileStream(opened, FileMode.Open, FileAccess.Read, FileShare.Read)
+                    ClickRow(pdfs.LV1, 1, "OnDoubleClick")
+                End Using
+                Assert.Equal(Path.Combine(Folder, "temp", "otherpdfs2.pdf"), ViewerFile())
 
                 ' With the window still open, the next weapon's own list shows.
                 ClickRow(main.LV1, 1)

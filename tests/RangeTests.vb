@@ -47,6 +47,17 @@ Public Class RangeTests
                 Answer("Yes", "OK")
                 Click(range.Button3)
                 Assert.Empty(Column("SELECT id FROM `range`"))
+
+                ' Save after Delete adds the new visit, and its TAC adds to the ammo's count.
+                range.TextBox1.Text = "East"
+                range.TextBox5.Text = "5"
+                Messages.Clear()
+                Answer("Yes", "OK")
+                Click(range.Button1)
+                Assert.Equal({"East"}, Column("SELECT rangename FROM `range`"))
+                Assert.Contains("New Item has been Added.", Messages)
+                Assert.DoesNotContain("New Item has been Updated.", Messages)
+                Assert.Equal({"55", "0"}, Column("SELECT tac FROM ammo ORDER BY id"))
             End Sub)
     End Sub
 
@@ -74,6 +85,11 @@ Public Class RangeTests
                 Click(range.PB1)
                 Dim pics = App.RangePics
                 Assert.True(pics.Visible)
+                ' Save and Delete with no thumbnail clicked only ask for one.
+                Answer("OK", "OK")
+                Click(pics.Button3)
+                Click(pics.Button2)
+                Assert.Equal(2, Messages.Where(Function(m) m = "No Picture chosen..").Count)
 
                 Answer("No")
                 Click(pics.PB2)
