@@ -20,7 +20,7 @@ Module connectsqlite
             If File.Exists(DBfile) Then
                 ' A wrong password fails at the first read after Open, made here so that it lands
                 ' in the Catch below.
-                connect = New SQLiteConnection(New SQLiteConnectionStringBuilder With {.DataSource = DBfile, .Version = 3, .Password = pwd}.ToString)
+                connect = New SQLiteConnection(New SQLiteConnectionStringBuilder With {.DataSource = DBfile, .Version = 3, .Password = pwd}.ToString, True)
 
                 If connect.State = ConnectionState.Closed Then
                     connect.Open()
