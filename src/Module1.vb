@@ -161,19 +161,16 @@ Module Module1
 
     Public Sub GetManModel(mods As String)
         Try
-            Dim Data As String
-            Data = mods
             ' InStr gives the comma position, and any nonzero value counts as True.
             If InStr(mods, ",") Then
-                Dim Model() As String
-                Model = Data.Split(",")
+                Dim parts() As String = mods.Split(",")
                 ' PadRight only pads to 25 characters. Longer names are not cut.
-                Manufacture = Model(0).PadRight(25)
+                Manufacture = parts(0).PadRight(25)
                 ' Only the text up to a second comma is kept, and any space after the first comma
                 ' stays at the start of Modelx.
-                Modelx = Model(1)
+                Modelx = parts(1)
             Else
-                Manufacture = Data.PadRight(25)
+                Manufacture = mods.PadRight(25)
                 Modelx = ""
             End If
         Catch ex As Exception
@@ -183,11 +180,10 @@ Module Module1
     Public Sub LoadCBbox(Data As String)
         Try
             If InStr(Data, ",") Then
-                Dim Model() As String
-                Model = Data.Split(",")
+                Dim parts() As String = Data.Split(",")
                 ' Unlike GetManModel, this appends ", " after the padded manufacturer.
-                Manufacture = Model(0).PadRight(25) & ", "
-                Modelx = Model(1)
+                Manufacture = parts(0).PadRight(25) & ", "
+                Modelx = parts(1)
 
             Else
                 Manufacture = Data.PadRight(25)
@@ -265,7 +261,7 @@ Module Module1
         End If
     End Sub
 
-    Public Function Colors(ByVal LV As ListView)
+    Public Sub Colors(ByVal LV As ListView)
         On Error Resume Next
         Dim icount As Integer
         For icount = 0 To LV.Items.Count - 1
@@ -278,7 +274,7 @@ Module Module1
             End If
 
         Next
-    End Function
+    End Sub
 
     Public Sub ColorTypes(LV As ListView)
         Dim i As Integer
@@ -288,13 +284,13 @@ Module Module1
         legendpath = Application.StartupPath & "\WepColorLegend.ini"
         Dim iniFile As IniFile = New IniFile(legendpath)
         For i = 0 To LV.Items.Count - 1
-            ' The fourth column's text is the INI section. A type with no section gets the
-            ' defaults 164 and 35.
+            ' The fourth column's text is the INI section. A type with no section gets black text
+            ' on white.
             key = LV.Items(i).SubItems(3).Text
 
             With iniFile
-                backcolor = .GetString(key, "backcolor", CStr(164)) 'user white
-                forecolor = .GetString(key, "forecolor", CStr(35)) 'Snow
+                backcolor = .GetString(key, "backcolor", CStr(KnownColor.White))
+                forecolor = .GetString(key, "forecolor", CStr(KnownColor.Black))
             End With
 
             ' The INI values are converted to KnownColor, so they must be numeric KnownColor
@@ -322,8 +318,8 @@ Module Module1
             key = LV.Items(i).SubItems(3).Text
 
             With iniFile
-                backcolor = .GetString(key, "backcolor", CStr(164)) 'user white
-                forecolor = .GetString(key, "forecolor", CStr(35)) 'Snow
+                backcolor = .GetString(key, "backcolor", CStr(KnownColor.White))
+                forecolor = .GetString(key, "forecolor", CStr(KnownColor.Black))
             End With
 
             LV.Items(i).BackColor = Drawing.Color.FromKnownColor(backcolor)
@@ -349,8 +345,8 @@ Module Module1
             key = LV.Items(i).SubItems(4).Text
 
             With iniFile
-                backcolor = .GetString(key, "backcolor", CStr(164)) 'user white
-                forecolor = .GetString(key, "forecolor", CStr(35)) 'Snow
+                backcolor = .GetString(key, "backcolor", CStr(KnownColor.White))
+                forecolor = .GetString(key, "forecolor", CStr(KnownColor.Black))
             End With
 
             LV.Items(i).BackColor = Drawing.Color.FromKnownColor(backcolor)
@@ -363,7 +359,7 @@ Module Module1
 
     End Sub
 
-    Public Function ColorCB(cb As ComboBox)
+    Public Sub ColorCB(cb As ComboBox)
         Dim colorIndex As String = ""
         Dim i, WID As Integer
         Dim backcolor, forecolor As String
@@ -389,8 +385,8 @@ Module Module1
 
 
                 With iniFile
-                    backcolor = .GetString(colorIndex, "backcolor", CStr(164)) 'user color
-                    forecolor = .GetString(colorIndex, "forecolor", CStr(35)) 'user color
+                    backcolor = .GetString(colorIndex, "backcolor", CStr(KnownColor.White))
+                    forecolor = .GetString(colorIndex, "forecolor", CStr(KnownColor.Black))
                 End With
 
             End While
@@ -402,9 +398,9 @@ Module Module1
         ' This closes the shared connection, so later users of connect must call Connection()
         ' again.
         connect.Close()
-    End Function
+    End Sub
 
-    Public Function SQLtxt(ByVal str As String)
+    Public Function SQLtxt(ByVal str As String) As String
 
         ' Doubling single quotes lets the value sit inside a single-quoted SQL literal.
         str = Replace(str, "'", "''")
