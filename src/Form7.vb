@@ -3,8 +3,8 @@ Imports System.ComponentModel
 Imports System.Data.SQLite
 
 Public Class Form7
-    Private Sub lV1_DrawColumnHeader(sender As Object, e As DrawListViewColumnHeaderEventArgs) Handles LV1.DrawColumnHeader
-        Dim sf As StringFormat = New StringFormat()
+    Private Sub LV1_DrawColumnHeader(sender As Object, e As DrawListViewColumnHeaderEventArgs) Handles LV1.DrawColumnHeader
+        Dim sf As New StringFormat()
         If e.Header.TextAlign = HorizontalAlignment.Center Then
             sf.Alignment = StringAlignment.Center
         ElseIf e.Header.TextAlign = HorizontalAlignment.Right Then
@@ -72,40 +72,20 @@ Public Class Form7
 
         ' The images come from decoded Base64 data, so each one is disposed before it is dropped
         ' to release its GDI handle.
-        If PB1.Image IsNot Nothing Then
-            PB1.Image.Dispose()
-            PB1.Image = Nothing
-        Else
-            PB1.Image = Nothing
-        End If
+        If PB1.Image IsNot Nothing Then PB1.Image.Dispose()
+        PB1.Image = Nothing
 
-        If PB2.Image IsNot Nothing Then
-            PB2.Image.Dispose()
-            PB2.Image = Nothing
-        Else
-            PB2.Image = Nothing
-        End If
+        If PB2.Image IsNot Nothing Then PB2.Image.Dispose()
+        PB2.Image = Nothing
 
-        If PB3.Image IsNot Nothing Then
-            PB3.Image.Dispose()
-            PB3.Image = Nothing
-        Else
-            PB3.Image = Nothing
-        End If
+        If PB3.Image IsNot Nothing Then PB3.Image.Dispose()
+        PB3.Image = Nothing
 
-        If PB4.Image IsNot Nothing Then
-            PB4.Image.Dispose()
-            PB4.Image = Nothing
-        Else
-            PB4.Image = Nothing
-        End If
+        If PB4.Image IsNot Nothing Then PB4.Image.Dispose()
+        PB4.Image = Nothing
 
-        If PB5.Image IsNot Nothing Then
-            PB5.Image.Dispose()
-            PB5.Image = Nothing
-        Else
-            PB5.Image = Nothing
-        End If
+        If PB5.Image IsNot Nothing Then PB5.Image.Dispose()
+        PB5.Image = Nothing
 
         ' Pictures can be opened only once a saved record is shown. Load and New disable them.
         PB1.Enabled = True
@@ -191,14 +171,13 @@ Public Class Form7
             PB4.Enabled = False
             PB5.Enabled = False
 
-            Dim txt As String = "MANUFACTURE"
             With LV1
                 .View = View.Details
                 .FullRowSelect = True
                 ' Width 0 hides the id while keeping it as the item text that LV1_Click reads.
                 .Columns.Add("ID", 0)
                 .Columns.Add("RANGE", 270)
-                .Columns.Add(txt.PadRight(25) & "MODEL", 440)
+                .Columns.Add("MANUFACTURE".PadRight(25) & "MODEL", 440)
                 .Columns.Add("DATE", 210)
             End With
 
@@ -208,20 +187,17 @@ Public Class Form7
             SQLcommand = connect.CreateCommand
             SQLcommand.CommandText = "Select id, weapon, model, rangename, date FROM range ORDER BY date DESC"
             Dim rdr As SQLiteDataReader = SQLcommand.ExecuteReader()
-            Dim Qwep As String = ""
             While rdr.Read()
 
-                With LV1
-                    Dim lvl As New ListViewItem
-                    lvl.Text = rdr("id")
-                    lvl.SubItems.Add(rdr("rangename").ToString)
-                    ' GetManModel runs for each row before Manufacture and Modelx are read, so the
-                    ' pair matches this row's weapon.
-                    GetManModel(rdr("weapon").ToString)
-                    lvl.SubItems.Add(Manufacture & " - " & Modelx)
-                    lvl.SubItems.Add(rdr("date").ToString)
-                    LV1.Items.Add(lvl)
-                End With
+                Dim lvl As New ListViewItem
+                lvl.Text = rdr("id")
+                lvl.SubItems.Add(rdr("rangename").ToString)
+                ' GetManModel runs for each row before Manufacture and Modelx are read, so the
+                ' pair matches this row's weapon.
+                GetManModel(rdr("weapon").ToString)
+                lvl.SubItems.Add(Manufacture & " - " & Modelx)
+                lvl.SubItems.Add(rdr("date").ToString)
+                LV1.Items.Add(lvl)
             End While
 
             rdr.Close()
@@ -291,7 +267,6 @@ Public Class Form7
             SQLcommand = connect.CreateCommand
             SQLcommand.CommandText = "Select * FROM `calibers` ORDER BY caliber"
 
-            CB1.Items.Clear()
             Dim rdr As SQLiteDataReader = SQLcommand.ExecuteReader()
             While rdr.Read()
                 CB1.Items.Add(rdr("caliber").ToString)
@@ -411,40 +386,20 @@ Public Class Form7
         TextBox5.Clear()
         DTP1.Value = Date.Now
 
-        If PB1.Image IsNot Nothing Then
-            PB1.Image.Dispose()
-            PB1.Image = Nothing
-        Else
-            PB1.Image = Nothing
-        End If
+        If PB1.Image IsNot Nothing Then PB1.Image.Dispose()
+        PB1.Image = Nothing
 
-        If PB2.Image IsNot Nothing Then
-            PB2.Image.Dispose()
-            PB2.Image = Nothing
-        Else
-            PB2.Image = Nothing
-        End If
+        If PB2.Image IsNot Nothing Then PB2.Image.Dispose()
+        PB2.Image = Nothing
 
-        If PB3.Image IsNot Nothing Then
-            PB3.Image.Dispose()
-            PB3.Image = Nothing
-        Else
-            PB3.Image = Nothing
-        End If
+        If PB3.Image IsNot Nothing Then PB3.Image.Dispose()
+        PB3.Image = Nothing
 
-        If PB4.Image IsNot Nothing Then
-            PB4.Image.Dispose()
-            PB4.Image = Nothing
-        Else
-            PB4.Image = Nothing
-        End If
+        If PB4.Image IsNot Nothing Then PB4.Image.Dispose()
+        PB4.Image = Nothing
 
-        If PB5.Image IsNot Nothing Then
-            PB5.Image.Dispose()
-            PB5.Image = Nothing
-        Else
-            PB5.Image = Nothing
-        End If
+        If PB5.Image IsNot Nothing Then PB5.Image.Dispose()
+        PB5.Image = Nothing
 
         PB1.Enabled = False
         PB2.Enabled = False
@@ -479,40 +434,20 @@ Public Class Form7
                     CB4.Text = ""
                     TextBox5.Clear()
                     DTP1.Value = Date.Now
-                    If PB1.Image IsNot Nothing Then
-                        PB1.Image.Dispose()
-                        PB1.Image = Nothing
-                    Else
-                        PB1.Image = Nothing
-                    End If
+                    If PB1.Image IsNot Nothing Then PB1.Image.Dispose()
+                    PB1.Image = Nothing
 
-                    If PB2.Image IsNot Nothing Then
-                        PB2.Image.Dispose()
-                        PB2.Image = Nothing
-                    Else
-                        PB2.Image = Nothing
-                    End If
+                    If PB2.Image IsNot Nothing Then PB2.Image.Dispose()
+                    PB2.Image = Nothing
 
-                    If PB3.Image IsNot Nothing Then
-                        PB3.Image.Dispose()
-                        PB3.Image = Nothing
-                    Else
-                        PB3.Image = Nothing
-                    End If
+                    If PB3.Image IsNot Nothing Then PB3.Image.Dispose()
+                    PB3.Image = Nothing
 
-                    If PB4.Image IsNot Nothing Then
-                        PB4.Image.Dispose()
-                        PB4.Image = Nothing
-                    Else
-                        PB4.Image = Nothing
-                    End If
+                    If PB4.Image IsNot Nothing Then PB4.Image.Dispose()
+                    PB4.Image = Nothing
 
-                    If PB5.Image IsNot Nothing Then
-                        PB5.Image.Dispose()
-                        PB5.Image = Nothing
-                    Else
-                        PB5.Image = Nothing
-                    End If
+                    If PB5.Image IsNot Nothing Then PB5.Image.Dispose()
+                    PB5.Image = Nothing
 
                     MsgBox("Item Deleted successfully.", MsgBoxStyle.OkCancel, "Item Delete")
                 Else
@@ -528,40 +463,20 @@ Public Class Form7
 
     Sub RefreshMe()
         Try
-            If PB1.Image IsNot Nothing Then
-                PB1.Image.Dispose()
-                PB1.Image = Nothing
-            Else
-                PB1.Image = Nothing
-            End If
+            If PB1.Image IsNot Nothing Then PB1.Image.Dispose()
+            PB1.Image = Nothing
 
-            If PB2.Image IsNot Nothing Then
-                PB2.Image.Dispose()
-                PB2.Image = Nothing
-            Else
-                PB2.Image = Nothing
-            End If
+            If PB2.Image IsNot Nothing Then PB2.Image.Dispose()
+            PB2.Image = Nothing
 
-            If PB3.Image IsNot Nothing Then
-                PB3.Image.Dispose()
-                PB3.Image = Nothing
-            Else
-                PB3.Image = Nothing
-            End If
+            If PB3.Image IsNot Nothing Then PB3.Image.Dispose()
+            PB3.Image = Nothing
 
-            If PB4.Image IsNot Nothing Then
-                PB4.Image.Dispose()
-                PB4.Image = Nothing
-            Else
-                PB4.Image = Nothing
-            End If
+            If PB4.Image IsNot Nothing Then PB4.Image.Dispose()
+            PB4.Image = Nothing
 
-            If PB5.Image IsNot Nothing Then
-                PB5.Image.Dispose()
-                PB5.Image = Nothing
-            Else
-                PB5.Image = Nothing
-            End If
+            If PB5.Image IsNot Nothing Then PB5.Image.Dispose()
+            PB5.Image = Nothing
 
             LV1.Items.Clear()
 
@@ -570,18 +485,15 @@ Public Class Form7
             ' This is the same query and row layout as Form7_Load; keep the two in step.
             SQLcommand.CommandText = "Select id, weapon, model, rangename, date FROM range ORDER BY date DESC"
             Dim rdr As SQLiteDataReader = SQLcommand.ExecuteReader()
-            Dim Qwep As String = ""
             While rdr.Read()
 
-                With LV1
-                    Dim lvl As New ListViewItem
-                    lvl.Text = rdr("id")
-                    lvl.SubItems.Add(rdr("rangename").ToString)
-                    GetManModel(rdr("weapon").ToString)
-                    lvl.SubItems.Add(Manufacture & " - " & Modelx)
-                    lvl.SubItems.Add(rdr("date").ToString)
-                    LV1.Items.Add(lvl)
-                End With
+                Dim lvl As New ListViewItem
+                lvl.Text = rdr("id")
+                lvl.SubItems.Add(rdr("rangename").ToString)
+                GetManModel(rdr("weapon").ToString)
+                lvl.SubItems.Add(Manufacture & " - " & Modelx)
+                lvl.SubItems.Add(rdr("date").ToString)
+                LV1.Items.Add(lvl)
             End While
 
             rdr.Close()
@@ -682,12 +594,10 @@ Public Class Form7
         Catch ex As Exception
             ' Leaves xWid unchanged when the lookup fails.
             connect.Close()
-            Exit Sub
         End Try
-        xWid = Val(CB5.Text)
     End Sub
 
-    Private Sub CheckBox1_CheckedChanged(sender As Object, e As EventArgs) Handles CB6.CheckedChanged
+    Private Sub CB6_CheckedChanged(sender As Object, e As EventArgs) Handles CB6.CheckedChanged
         Weapon()
     End Sub
 

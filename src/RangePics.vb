@@ -3,26 +3,24 @@ Imports System.ComponentModel
 Imports System.Data.SQLite
 Public Class RangePics
     Dim PicNum As Integer
-    Sub viewimage(picid As String)
-        Dim targetfield As String
-        targetfield = "Pic" & picid
+    Sub ViewImage(picid As String)
+        Dim targetfield As String = "Pic" & picid
         Dim strPic As String = ""
-        Call Connection()
+        Connection()
         SQLcommand = connect.CreateCommand
         ' picid only comes from the thumbnail handlers as 1 to 5, so the concatenated column is
         ' always Pic1 to Pic5.
         SQLcommand.CommandText = "SELECT `" & targetfield & "` FROM range WHERE id = @id"
         SQLcommand.Parameters.AddWithValue("@id", CStr(Xid))
         Dim SQLreader As SQLiteDataReader = SQLcommand.ExecuteReader()
-        While (SQLreader.Read())
-            strPic = CStr(SQLreader(CStr(targetfield & "")).ToString)
+        While SQLreader.Read()
+            strPic = SQLreader(targetfield).ToString
         End While
 
         If strPic <> "" Then
             PBX.Image = Base64ToImage(strPic)
         Else
-            Dim _msg As DialogResult = MsgBox("Would you like to add an image?", MsgBoxStyle.YesNo, "Add Image")
-            If _msg = MsgBoxResult.Yes Then
+            If MsgBox("Would you like to add an image?", MsgBoxStyle.YesNo, "Add Image") = MsgBoxResult.Yes Then
                 ' The handler ignores its arguments, so it can be called directly to open the file
                 ' picker.
                 Me.Button1_Click(Nothing, Nothing)
@@ -36,29 +34,28 @@ Public Class RangePics
     End Sub
     Private Sub RangePics_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         Try
-            Dim SQLreader As SQLiteDataReader
-            Call Connection()
+            Connection()
 
             SQLcommand = connect.CreateCommand
             SQLcommand.CommandText = "Select id, pic1, pic2, pic3, pic4, pic5 FROM range WHERE id=@id"
             SQLcommand.Parameters.AddWithValue("@id", CStr(Xid))
             ' Get a single record from SQLite
-            SQLreader = SQLcommand.ExecuteReader
+            Dim SQLreader As SQLiteDataReader = SQLcommand.ExecuteReader
             While SQLreader.Read
                 If SQLreader("pic1") <> "" Then
-                    PB1.Image = Base64ToImage(CType(SQLreader("pic1"), String))
+                    PB1.Image = Base64ToImage(SQLreader("pic1"))
                 End If
                 If SQLreader("pic2") <> "" Then
-                    PB2.Image = Base64ToImage(CType(SQLreader("pic2"), String))
+                    PB2.Image = Base64ToImage(SQLreader("pic2"))
                 End If
                 If SQLreader("pic3") <> "" Then
-                    PB3.Image = Base64ToImage(CType(SQLreader("pic3"), String))
+                    PB3.Image = Base64ToImage(SQLreader("pic3"))
                 End If
                 If SQLreader("pic4") <> "" Then
-                    PB4.Image = Base64ToImage(CType(SQLreader("pic4"), String))
+                    PB4.Image = Base64ToImage(SQLreader("pic4"))
                 End If
                 If SQLreader("pic5") <> "" Then
-                    PB5.Image = Base64ToImage(CType(SQLreader("pic5"), String))
+                    PB5.Image = Base64ToImage(SQLreader("pic5"))
                 End If
             End While
             SQLreader.Close()
@@ -70,7 +67,7 @@ Public Class RangePics
     End Sub
 
     Private Sub Button1_Click(sender As Object, e As EventArgs) Handles Button1.Click
-        Dim theDialog As OpenFileDialog = New OpenFileDialog With {
+        Dim theDialog As New OpenFileDialog With {
             .Filter = "Image (*.jpg)|*.jpg|All Files|*.*"
         }
         If theDialog.ShowDialog() = DialogResult.OK Then
@@ -90,7 +87,7 @@ Public Class RangePics
     Private Sub PB1_Click(sender As Object, e As EventArgs) Handles PB1.Click
         PicNum = 1
         Label1.Text = "Picture 1 selected"
-        viewimage(1)
+        ViewImage(1)
     End Sub
 
     Private Sub Button3_Click(sender As Object, e As EventArgs) Handles Button3.Click
@@ -99,7 +96,7 @@ Public Class RangePics
             Exit Sub
         End If
         Dim targetfield As String = "Pic" & PicNum.ToString
-        Call Connection()
+        Connection()
         SQLcommand = connect.CreateCommand
         SQLcommand.CommandTimeout = 5
         ' A column name cannot be a query parameter, so it is built from PicNum. PicNum stays 0
@@ -120,25 +117,25 @@ Public Class RangePics
     Private Sub PB2_Click(sender As Object, e As EventArgs) Handles PB2.Click
         PicNum = 2
         Label1.Text = "Picture 2 selected"
-        viewimage(2)
+        ViewImage(2)
     End Sub
 
     Private Sub PB3_Click(sender As Object, e As EventArgs) Handles PB3.Click
         PicNum = 3
         Label1.Text = "Picture 3 selected"
-        viewimage(3)
+        ViewImage(3)
     End Sub
 
     Private Sub PB4_Click(sender As Object, e As EventArgs) Handles PB4.Click
         PicNum = 4
         Label1.Text = "Picture 4 selected"
-        viewimage(4)
+        ViewImage(4)
     End Sub
 
     Private Sub PB5_Click(sender As Object, e As EventArgs) Handles PB5.Click
         PicNum = 5
         Label1.Text = "Picture 5 selected"
-        viewimage(5)
+        ViewImage(5)
     End Sub
 
     Private Sub Button2_Click(sender As Object, e As EventArgs) Handles Button2.Click
@@ -149,9 +146,8 @@ Public Class RangePics
             Exit Sub
         End If
         Dim targetfield As String = "Pic" & PicNum.ToString
-        Dim _msg As DialogResult = MsgBox("Are you sure you want to delete this picture? ", MsgBoxStyle.YesNo, "Delete Picture")
-        If _msg = MsgBoxResult.Yes Then
-            Call Connection()
+        If MsgBox("Are you sure you want to delete this picture? ", MsgBoxStyle.YesNo, "Delete Picture") = MsgBoxResult.Yes Then
+            Connection()
             SQLcommand = connect.CreateCommand
             ' The slot is set to an empty string rather than NULL, which the load checks read back
             ' as no picture.
@@ -171,61 +167,40 @@ Public Class RangePics
     ''' </summary>
     Private Sub Refreshme()
         Try
-            If PB1.Image IsNot Nothing Then
-                PB1.Image.Dispose()
-                PB1.Image = Nothing
-            Else
-                PB1.Image = Nothing
-            End If
-            If PB2.Image IsNot Nothing Then
-                PB2.Image.Dispose()
-                PB2.Image = Nothing
-            Else
-                PB2.Image = Nothing
-            End If
-            If PB3.Image IsNot Nothing Then
-                PB3.Image.Dispose()
-                PB3.Image = Nothing
-            Else
-                PB3.Image = Nothing
-            End If
-            If PB4.Image IsNot Nothing Then
-                PB4.Image.Dispose()
-                PB4.Image = Nothing
-            Else
-                PB4.Image = Nothing
-            End If
-            If PB5.Image IsNot Nothing Then
-                PB5.Image.Dispose()
-                PB5.Image = Nothing
-            Else
-                PB5.Image = Nothing
-            End If
+            If PB1.Image IsNot Nothing Then PB1.Image.Dispose()
+            PB1.Image = Nothing
+            If PB2.Image IsNot Nothing Then PB2.Image.Dispose()
+            PB2.Image = Nothing
+            If PB3.Image IsNot Nothing Then PB3.Image.Dispose()
+            PB3.Image = Nothing
+            If PB4.Image IsNot Nothing Then PB4.Image.Dispose()
+            PB4.Image = Nothing
+            If PB5.Image IsNot Nothing Then PB5.Image.Dispose()
+            PB5.Image = Nothing
 
-            Dim SQLreader As SQLiteDataReader
-            Call Connection()
+            Connection()
 
             SQLcommand = connect.CreateCommand
             SQLcommand.CommandText = "Select id, pic1, pic2, pic3, pic4, pic5 FROM range WHERE id=@id"
             SQLcommand.Parameters.AddWithValue("@id", CStr(Xid))
             ' Get a single record from SQLite
-            SQLreader = SQLcommand.ExecuteReader
+            Dim SQLreader As SQLiteDataReader = SQLcommand.ExecuteReader
             While SQLreader.Read
                 ' An empty value means the slot has no picture and its thumbnail stays blank.
                 If SQLreader("pic1") <> "" Then
-                    PB1.Image = Base64ToImage(CType(SQLreader("pic1"), String))
+                    PB1.Image = Base64ToImage(SQLreader("pic1"))
                 End If
                 If SQLreader("pic2") <> "" Then
-                    PB2.Image = Base64ToImage(CType(SQLreader("pic2"), String))
+                    PB2.Image = Base64ToImage(SQLreader("pic2"))
                 End If
                 If SQLreader("pic3") <> "" Then
-                    PB3.Image = Base64ToImage(CType(SQLreader("pic3"), String))
+                    PB3.Image = Base64ToImage(SQLreader("pic3"))
                 End If
                 If SQLreader("pic4") <> "" Then
-                    PB4.Image = Base64ToImage(CType(SQLreader("pic4"), String))
+                    PB4.Image = Base64ToImage(SQLreader("pic4"))
                 End If
                 If SQLreader("pic5") <> "" Then
-                    PB5.Image = Base64ToImage(CType(SQLreader("pic5"), String))
+                    PB5.Image = Base64ToImage(SQLreader("pic5"))
                 End If
             End While
             SQLreader.Close()
