@@ -49,24 +49,24 @@ Public Class AmmoLegend
         Label2.Text = ""
         Label3.Text = ""
         Dim backcolor As String
-        Dim backcolornam As String
+        Dim backcolorname As String
         Dim forecolor As String
-        Dim forecolornam As String
+        Dim forecolorname As String
         ' Each caliber is its own INI section; these key names must match the ones Button1_Click
         ' writes.
         With New IniFile(Application.StartupPath + "\ColorLegend.ini")
             backcolor = .GetString(Label1.Text, "backcolor", CStr(KnownColor.White))
-            backcolornam = .GetString(Label1.Text, "backcolorname", "White")
+            backcolorname = .GetString(Label1.Text, "backcolorname", "White")
             forecolor = .GetString(Label1.Text, "forecolor", CStr(KnownColor.Black))
-            forecolornam = .GetString(Label1.Text, "forecolorname", "Black")
+            forecolorname = .GetString(Label1.Text, "forecolorname", "Black")
         End With
         Try
             ' Whatever the INI holds must convert to KnownColor; on failure the catch keeps the
             ' reset state from above.
             Label1.BackColor = Color.FromKnownColor(backcolor)
-            Label2.Text = backcolornam
+            Label2.Text = backcolorname
             Label1.ForeColor = Color.FromKnownColor(forecolor)
-            Label3.Text = forecolornam
+            Label3.Text = forecolorname
         Catch ex As Exception
 
         End Try

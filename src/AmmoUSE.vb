@@ -11,7 +11,6 @@ Public Class AmmoUSE
             SQLcommand = connect.CreateCommand
             SQLcommand.CommandText = "Select * FROM `ammo` ORDER BY `caliber`, `brand`, `style`, `shotshell`"
             dr = SQLcommand.ExecuteReader
-            LV1.Items.Clear
             Do While dr.Read
                 Dim newrow As New ListViewItem
                 newrow.Text = dr("id")
@@ -31,12 +30,11 @@ Public Class AmmoUSE
                 newrow.SubItems.Add(Val(dr("perbox").ToString) * Val(dr("boxes").ToString) - Val(dr("tac").ToString))
                 newrow.SubItems.Add(dr("tac").ToString)
                 LV1.Items.Add(newrow)
-                newrow = Nothing
             Loop
-            dr.Close
-            dr.Dispose
-            SQLcommand.Dispose
-            connect.Close
+            dr.Close()
+            dr.Dispose()
+            SQLcommand.Dispose()
+            connect.Close()
 
             If Form1.CheckBox3.Checked = True Then
                 ColorAmmoTypes(LV1)
@@ -71,14 +69,14 @@ Public Class AmmoUSE
 
     Private Sub LV1_DoubleClick(sender As Object, e As EventArgs) Handles LV1.DoubleClick
         ' Index 0 is the ID text, so 7 is the TAC column, 4 weight and 3 caliber.
-        AmmoCount = LV1.SelectedItems.Item(0).SubItems(7).Text()
-        AmmoID = LV1.SelectedItems.Item(0).Text()
-        AmmoWeight = LV1.SelectedItems.Item(0).SubItems(4).Text()
-        AmmoCaliber = LV1.SelectedItems.Item(0).SubItems(3).Text()
+        AmmoCount = LV1.SelectedItems.Item(0).SubItems(7).Text
+        AmmoID = LV1.SelectedItems.Item(0).Text
+        AmmoWeight = LV1.SelectedItems.Item(0).SubItems(4).Text
+        AmmoCaliber = LV1.SelectedItems.Item(0).SubItems(3).Text
         Form7.CB1.Text = AmmoCaliber
         Form7.TextBox4.Text = AmmoWeight
-        Form7.TextBox2.Text = LV1.SelectedItems.Item(0).SubItems(2).Text()
-        Form7.TextBox3.Text = LV1.SelectedItems.Item(0).SubItems(5).Text()
+        Form7.TextBox2.Text = LV1.SelectedItems.Item(0).SubItems(2).Text
+        Form7.TextBox3.Text = LV1.SelectedItems.Item(0).SubItems(5).Text
         Me.Close()
     End Sub
 End Class

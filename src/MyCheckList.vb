@@ -50,13 +50,12 @@ Public Class MyCheckList
 
             LV1.Items.Clear()
             While reader.Read
-                Dim listx As New ListViewItem
-                listx.Text = reader("name")
-                listx.SubItems.Add(reader("name").ToString)
-                listx.SubItems.Add(reader("type").ToString)
+                Dim row As New ListViewItem
+                row.Text = reader("name")
+                row.SubItems.Add(reader("name").ToString)
+                row.SubItems.Add(reader("type").ToString)
 
-                LV1.Items.Add(listx)
-                listx = Nothing
+                LV1.Items.Add(row)
             End While
 
             reader.Close()
@@ -75,9 +74,6 @@ Public Class MyCheckList
 
     Sub Check4Tables(TableName As String)
 
-        Dim tbl As String = ""
-
-
         Connection()
         SQLcommand = connect.CreateCommand
 
@@ -85,55 +81,52 @@ Public Class MyCheckList
         ' 1.
         SQLcommand.CommandText = "Select count(*) As cnt FROM sqlite_master WHERE type='table' AND name=@name"
         SQLcommand.Parameters.AddWithValue("@name", TableName)
-        Dim rdx As SQLiteDataReader = SQLcommand.ExecuteReader
-        While rdx.Read
-            TableExist = rdx("cnt")
+        Dim reader As SQLiteDataReader = SQLcommand.ExecuteReader
+        While reader.Read
+            TableExist = reader("cnt")
         End While
-        rdx.Close()
-        rdx.Dispose()
+        reader.Close()
+        reader.Dispose()
         SQLcommand.Dispose()
         connect.Close()
 
         ' Any count other than 1 is treated as missing and triggers table creation.
-        If TableExist = 1 Then       ' Do Nothing table exist
-        Else
-            tbl = TableName
-
+        If TableExist <> 1 Then
             MsgBox("Table " & TableName & " not found")
             ' Under Option Compare Text these cases match regardless of case. A name not listed
             ' here shows the message but creates nothing.
-            Select Case tbl
-                Case = "accessories"
+            Select Case TableName
+                Case "accessories"
                     CheckData.Accessories1()
-                Case = "acclist"
+                Case "acclist"
                     CheckData.Acclist1()
-                Case = "actiontypes"
+                Case "actiontypes"
                     CheckData.Actiontypes1()
-                Case = "ammo"
+                Case "ammo"
                     CheckData.Ammo1()
-                Case = "boxcount"
+                Case "boxcount"
                     CheckData.BoxCount1()
-                Case = "bullet"
+                Case "bullet"
                     CheckData.Bullettypes1()
-                Case = "calibers"
+                Case "calibers"
                     CheckData.Calibers1()
-                Case = "maintenance"
+                Case "maintenance"
                     CheckData.Maintenance1()
-                Case = "range"
+                Case "range"
                     CheckData.Range1()
-                Case = "shotgun"
+                Case "shotgun"
                     CheckData.Shotgun1()
-                Case = "wep"
+                Case "wep"
                     CheckData.WEP1()
-                Case = "weptypes"
+                Case "weptypes"
                     CheckData.Weptypes1()
-                Case = "otherpdfs"
+                Case "otherpdfs"
                     CheckData.CreateOtherpdfs1()
-                Case = "structure"
+                Case "structure"
                     CheckData.Structures1()
-                Case = "tools"
+                Case "tools"
                     CheckData.Tools1()
-                Case = "GeneralNotes"
+                Case "GeneralNotes"
                     CheckData.GeneralNotes1()
             End Select
         End If
@@ -142,15 +135,10 @@ Public Class MyCheckList
 
 
     Sub SearchList()
-        Dim ExcludeFromList As String = ""           ' Hyper-text or if the column name is a keyword(NO ESCAPE CHAR) in a SQL statement
-        Dim Unusable As String = ""                  ' dead end columns
-        Dim tdata As String = ""                     ' test column to see if it works
         Dim tblN As String = ""
         Dim tblC As String = ""
         Dim tblT As String = ""
-        Dim ft As Boolean = False                    ' Found a column
 
-        Dim xcount As Integer = LV2.Items.Count
         Dim i As Integer = 0
 
         lv3.Items.Clear()
@@ -159,11 +147,11 @@ Public Class MyCheckList
 
         ' Each LV2 row holds the table, column and type expected by the program. Every row is
         ' checked against the live database.
-        For Each itemy As ListViewItem In LV2.Items
+        For Each expected As ListViewItem In LV2.Items
             Thread.Sleep(10)
-            tblN = itemy.Text
-            tblC = itemy.SubItems(1).Text
-            tblT = itemy.SubItems(2).Text
+            tblN = expected.Text
+            tblC = expected.SubItems(1).Text
+            tblT = expected.SubItems(2).Text
 
             Label7.Text = tblN
             Label8.Text = tblC
@@ -189,12 +177,11 @@ Public Class MyCheckList
                 connect.Close()
 
             Catch ex As Exception
-                Dim listy As New ListViewItem
-                listy.Text = tblN
-                listy.SubItems.Add(tblC)
-                listy.SubItems.Add(tblT)
-                lv3.Items.Add(listy)
-                listy = Nothing
+                Dim missing As New ListViewItem
+                missing.Text = tblN
+                missing.SubItems.Add(tblC)
+                missing.SubItems.Add(tblT)
+                lv3.Items.Add(missing)
 
                 ' Refresh is needed because this loop runs on the UI thread and the form repaints
                 ' only when forced.
@@ -205,9 +192,6 @@ Public Class MyCheckList
 
             tblN = ""
             tblC = ""
-            ExcludeFromList = ""
-            Unusable = ""
-            tdata = ""
             ' This adds one for every row on top of the one added for each failure. For example,
             ' 100 rows with 3 failures leave Label3 at 103.
             i += 1
@@ -325,19 +309,18 @@ Public Class MyCheckList
                 "GeneralNotes,id,INTEGER Not NULL UNIQUE", "GeneralNotes,title,TEXT", "GeneralNotes,note,TEXT", "GeneralNotes,date,TEXT", "GeneralNotes,receipt,BLOB", "GeneralNotes,receiptname,TEXT",
                 "structure,id,INTEGER Not NULL UNIQUE", "structure,table,TEXT", "structure,column,TEXT", "structure,type,TEXT",
                 "tools,id,INTEGER Not NULL UNIQUE", "tools,brand,TEXT", "tools,model,TEXT", "tools,description,TEXT", "tools,notes,TEXT", "tools,serial,TEXT", "tools,purchasedate,TEXT", "tools,manual,BLOB", "tools,Manualname,TEXT"}
-            For Each Itemx As String In listed
+            For Each entry As String In listed
                 ' Each entry must be exactly "table,column,type" with no comma inside the type.
                 ' For example, "ammo,+p,INTEGER NOT NULL DEFAULT 0" gives "ammo", "+p" and
                 ' "INTEGER NOT NULL DEFAULT 0". An entry with fewer than three parts throws, and
                 ' the Catch then skips all remaining entries.
-                Dim sarray As String() = Itemx.Split(","c)
+                Dim parts As String() = entry.Split(","c)
 
-                Dim listzx As New ListViewItem
-                listzx.Text = sarray(0)
-                listzx.SubItems.Add(sarray(1))
-                listzx.SubItems.Add(sarray(2))
-                LV2.Items.Add(listzx)
-                listzx = Nothing
+                Dim row As New ListViewItem
+                row.Text = parts(0)
+                row.SubItems.Add(parts(1))
+                row.SubItems.Add(parts(2))
+                LV2.Items.Add(row)
             Next
         Catch ex As Exception
             MsgBox("Structures , " & ex.Message)
@@ -349,11 +332,9 @@ Public Class MyCheckList
     End Sub
 
     Private Sub Button3_Click(sender As Object, e As EventArgs) Handles Button3.Click
-        Dim nom As Integer
-
         ' Every name in ListBox1 is checked, not just the selected one.
-        For nom = 0 To ListBox1.Items.Count - 1
-            Check4Tables(ListBox1.Items(nom).ToString)
+        For i As Integer = 0 To ListBox1.Items.Count - 1
+            Check4Tables(ListBox1.Items(i).ToString)
         Next
         MsgBox("Table check is complete")
     End Sub

@@ -6,7 +6,7 @@ Imports System.IO
 ''' Lists, adds, opens and deletes the PDFs stored for the current tab id.
 ''' </summary>
 Public Class OtherPDFs
-    Private Sub lV1_DrawColumnHeader(ByVal sender As Object, ByVal e As System.Windows.Forms.DrawListViewColumnHeaderEventArgs) Handles LV1.DrawColumnHeader
+    Private Sub LV1_DrawColumnHeader(ByVal sender As Object, ByVal e As System.Windows.Forms.DrawListViewColumnHeaderEventArgs) Handles LV1.DrawColumnHeader
         ' Left-aligned headers keep the default near alignment.
         Dim sf As New StringFormat()
         If e.Header.TextAlign = HorizontalAlignment.Center Then
@@ -44,7 +44,7 @@ Public Class OtherPDFs
         Try
             connectSQLite.Connection()
             connectSQLite.SQLcommand = connectSQLite.connect.CreateCommand()
-            connectSQLite.SQLcommand.CommandText = ("Select `id`,`description`,`tabid` FROM `otherpdfs` Where `tabid`=@tabid ORDER BY `id`")
+            connectSQLite.SQLcommand.CommandText = "Select `id`,`description`,`tabid` FROM `otherpdfs` Where `tabid`=@tabid ORDER BY `id`"
             ' The tab id is bound as text here and on insert, so listed rows match inserted ones.
             connectSQLite.SQLcommand.Parameters.AddWithValue("tabid", CStr(sID))
             rdr = connectSQLite.SQLcommand.ExecuteReader()
@@ -52,7 +52,7 @@ Public Class OtherPDFs
             Do While rdr.Read
                 Dim lvitem As New ListViewItem
                 lvitem.Text = rdr("id")
-                lvitem.SubItems.Add((rdr("description")).ToString)
+                lvitem.SubItems.Add(rdr("description").ToString)
                 LV1.Items.Add(lvitem)
             Loop
             rdr.Close()
@@ -82,9 +82,7 @@ Public Class OtherPDFs
             If OFD1.ShowDialog() = Windows.Forms.DialogResult.OK Then
                 pdfPath = OFD1.FileName
                 pdfFile = OFD1.SafeFileName
-                If pdfPath = "" Then
-
-                Else
+                If pdfPath <> "" Then
                     Cursor = Cursors.WaitCursor
                     connectSQLite.Connection()
                     connectSQLite.SQLcommand = connectSQLite.connect.CreateCommand()
@@ -93,7 +91,7 @@ Public Class OtherPDFs
                     ' never copied into the manuals folder, which only serves as the dialog's
                     ' start folder.
                     Dim pdf() As Byte = File.ReadAllBytes(pdfPath)
-                    connectSQLite.SQLcommand.CommandText = ("INSERT INTO `otherpdfs` (`description`,`tabid`,`data`) values (@description,@tabid,@pdfFile);")
+                    connectSQLite.SQLcommand.CommandText = "INSERT INTO `otherpdfs` (`description`,`tabid`,`data`) values (@description,@tabid,@pdfFile);"
                     connectSQLite.SQLcommand.Parameters.AddWithValue("description", pdfFile)
                     connectSQLite.SQLcommand.Parameters.AddWithValue("tabid", CStr(sID))
                     connectSQLite.SQLcommand.Parameters.AddWithValue("pdfFile", pdf)
@@ -132,7 +130,7 @@ Public Class OtherPDFs
                 connectSQLite.connect.Close()
                 Exit Sub
             End If
-            Dim pdf() As Byte = connectSQLite.SQLcommand.ExecuteScalar
+            Dim pdf() As Byte = exist
             ' Each stored PDF has a temp file of its own, named by its id, so one still held open
             ' by the viewer does not stop another from opening. FileMode.Create truncates it.
             Dim temp As String = Application.StartupPath & "\temp\otherpdfs" & LV1.SelectedItems(0).Text & ".pdf"
@@ -158,7 +156,7 @@ Public Class OtherPDFs
                 If MsgBox("Are you sure you want to delete this record? '" & LV1.SelectedItems(0).SubItems(1).Text & "'", MsgBoxStyle.YesNo, "Delete PDF") = MsgBoxResult.Yes Then
                     connectSQLite.Connection()
                     connectSQLite.SQLcommand = connectSQLite.connect.CreateCommand()
-                    connectSQLite.SQLcommand.CommandText = ("DELETE FROM `otherpdfs` WHERE id=@id")
+                    connectSQLite.SQLcommand.CommandText = "DELETE FROM `otherpdfs` WHERE id=@id"
                     connectSQLite.SQLcommand.Parameters.AddWithValue("id", LV1.SelectedItems(0).Text)
                     connectSQLite.SQLcommand.ExecuteNonQuery()
                     connectSQLite.SQLcommand.Dispose()
@@ -170,7 +168,6 @@ Public Class OtherPDFs
                 End If
             Else
                 MsgBox("Canceled Delete because no item was selected.", MsgBoxStyle.Exclamation, "Cancel Delete")
-                Exit Sub
             End If
         Catch ex As Exception
             MsgBox("Nothing selected or invalid entry", MsgBoxStyle.OkCancel, "Error")

@@ -34,10 +34,8 @@ Module connectsqlite
                 If response = vbYes Then 'Yes
                     progress.Label1.Text = "Create new Database"
                     progress.Text = "Create Database"
-                    Dim mld As String
                     progress.Show()
                     progress.Cursor = Cursors.WaitCursor
-                    mld = ""
                     DataCreat.CreateData()
                     Form1.Refreshme(inx, "Brand")
                     progress.Cursor = Cursors.Default
