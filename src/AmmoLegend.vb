@@ -35,7 +35,6 @@ Public Class AmmoLegend
             ' Any database error clears pwd and reopens Login.
             pwd = ""
             Login.Show()
-            Exit Sub
         End Try
     End Sub
 

@@ -53,7 +53,7 @@ Partial Public Class Form1
     End Sub
 
     Private Sub LV1_DrawColumnHeader(sender As Object, e As DrawListViewColumnHeaderEventArgs) Handles LV1.DrawColumnHeader, LV2.DrawColumnHeader
-        Dim sf As StringFormat = New StringFormat()
+        Dim sf As New StringFormat()
         If e.Header.TextAlign = HorizontalAlignment.Center Then
             sf.Alignment = StringAlignment.Center
         ElseIf e.Header.TextAlign = HorizontalAlignment.Right Then
