@@ -63,6 +63,8 @@ Partial Public Class Form1
         e.Graphics.FillRectangle(Brushes.LightGray, e.Bounds)
         Dim f As New Font("Consolas", 12, FontStyle.Bold)
         e.Graphics.DrawString(e.Header.Text, f, Brushes.Black, e.Bounds, sf)
+        f.Dispose()
+        sf.Dispose()
     End Sub
 
     Private Sub LV1_DrawItem(sender As Object, e As DrawListViewItemEventArgs) Handles LV1.DrawItem, LV2.DrawItem
